@@ -9,7 +9,7 @@ Partial Public Class CreateWebsiteForm
     ''' Starts empty rather than Nothing, so string tests and concatenation on it work before a
     ''' value is assigned.
     ''' </summary>
-    Dim ssnFile As String = ""
+    Public ssnFile As String = ""
     ''' <summary>
     ''' Defaults to True for every new instance of the form.
     ''' </summary>

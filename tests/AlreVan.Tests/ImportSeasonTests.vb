@@ -1,0 +1,37 @@
+Imports System.Reflection
+Imports Mono.Data.Sqlite
+
+Public Class ImportSeasonTests
+
+    <Fact>
+    Public Sub ImportFillsTheFourTablesFromTheStatFiles()
+        Dim folder As String = TestFolder()
+        mdbDir = folder
+        Dim sts As String = WriteSeason(folder)
+        Dim form As New ImportSeasonForm
+        form.Show()
+        SetField(form, "seasonFile", Path.GetFileName(sts))
+        SetField(form, "seasonFilePath", folder)
+        form.DatasetNameBox.Text = "1999"
+        form.ImportSeasonButton.PerformClick()
+
+        Assert.Equal("13", form.FldSumRecordLabel.Text)
+        Assert.Equal(Color.LightGreen, form.FldSumRecordLabel.BackColor)
+        Using db As New SqliteConnection("Data Source=" & folder & "1999.mdb")
+            db.Open()
+            Assert.Equal(3L, Query(db, "SELECT COUNT(*) FROM Stat_Summary"))
+            Assert.Equal("Bears       ", Query(db, "SELECT Hnam FROM Stat_Summary WHERE Vnam = 'Lions       '"))
+            Assert.Equal(21.0, Query(db, "SELECT BHits FROM Batting_Summary WHERE BNam LIKE 'Gus Gray%'"))
+            Assert.Equal(18.0, Query(db, "SELECT PInns FROM Pitching_Summary WHERE PNam LIKE 'Kid Kane%'"))
+            Assert.Equal(150.0, Query(db, "SELECT FPutOutsByPos2 FROM Fielding_Summary WHERE FNam LIKE 'Hal Hill%'"))
+        End Using
+        form.Close()
+    End Sub
+
+    Private Shared Function Query(ByVal db As SqliteConnection, ByVal sql As String) As Object
+        Using command As New SqliteCommand(sql, db)
+            Return command.ExecuteScalar()
+        End Using
+    End Function
+
+End Class
