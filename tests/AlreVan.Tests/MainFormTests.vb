@@ -61,4 +61,24 @@ Public Class MainFormTests
         form.Close()
     End Sub
 
+    <Fact>
+    Public Sub AboutBoxOpensFromTheHelpMenuAndClosesOnAClick()
+        Dim form As New MainForm
+        form.Show()
+        Dim shown As SBSEAboutBox = Nothing, logo As Image = Nothing
+        Dim closer As New Timer With {.Interval = 100}
+        AddHandler closer.Tick, Sub()
+                                    closer.Stop()
+                                    shown = Application.OpenForms.OfType(Of SBSEAboutBox)().Single()
+                                    logo = shown.LogoPictureBox.Image
+                                    GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(shown.Label2, {EventArgs.Empty})
+                                End Sub
+        closer.Start()
+        form.AboutToolStripMenuItem.PerformClick()
+        Assert.NotNull(logo)
+        Assert.StartsWith("Imports a baseball league", shown.TextBoxDescription.Text)
+        Assert.True(shown.IsDisposed)
+        form.Close()
+    End Sub
+
 End Class
