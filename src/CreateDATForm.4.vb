@@ -340,6 +340,7 @@ Partial Public Class CreateDATForm
         Dim nt As String
         Dim hd As Boolean
         Dim te As String
+        Dim ph As String
 
         ' With no file name, nothing is opened or written.
         If DATNameBox.Text = "" Then
@@ -365,17 +366,17 @@ Partial Public Class CreateDATForm
         hd = False
         pv = ""
 
-        If LeagueBox.Text = "" Then
+        If TeamLeagueBox.Text = "" Then
             ' A single space keeps the league field from collapsing, so the header keeps its
             ' layout.
             lg = " "
         Else
-            lg = LeagueBox.Text
+            lg = TeamLeagueBox.Text
         End If
-        If DivisionBox.Text = "" Then
+        If TeamDivisionBox.Text = "" Then
             dv = " "
         Else
-            dv = DivisionBox.Text
+            dv = TeamDivisionBox.Text
         End If
         If DATDisplayBox.Text = "" Then
             dp = "            "
@@ -392,8 +393,9 @@ Partial Public Class CreateDATForm
             pe = "PE=" & ParkEffectBox.Text
         End If
 
+        ph = ""
         If picturePath <> "" Then
-            picturePath = "PH=" & picturePath
+            ph = "PH=" & picturePath
         End If
 
         If ColorComboBox.Text = "" Or ColorComboBox.Text = "Default" Then
@@ -443,12 +445,12 @@ Partial Public Class CreateDATForm
             hd = True
             pv = pe
         End If
-        If picturePath <> "" Then
+        If ph <> "" Then
             hd = True
             If pv <> "" Then
-                pv = pv & "," & picturePath
+                pv = pv & "," & ph
             Else
-                pv = picturePath
+                pv = ph
             End If
         End If
         ' An empty colour becomes "Default", so the test below treats a blank box and "Default"
@@ -528,8 +530,13 @@ Partial Public Class CreateDATForm
         StartersList.Items.Clear()
         PitchersList.Items.Clear()
         BenchList.Items.Clear()
-        ' ReserveList gets no header row here, unlike the starters, pitchers and bench lists.
         ReserveList.Items.Clear()
+        StarterTotalLabel.Text = 0
+        PitcherTotalLabel.Text = 0
+        TotalBenchLabel.Text = 0
+        MakeBatterStarterButton.Enabled = True
+        PlacePitcherButton.Enabled = True
+        BenchBatterButton.Enabled = True
 
         item = New ListViewItem()
         item.Text = "*                           AB Hit  2B  3B  HR  BB  SO RBI B DEF SB CS Gam Gam-P Gam-P Gam-P Gam-P"
@@ -540,6 +547,9 @@ Partial Public Class CreateDATForm
         item = New ListViewItem()
         item.Text = "*                           AB Hit  2B  3B  HR  BB  SO RBI B DEF SB CS Gam Gam-P Gam-P Gam-P Gam-P"
         BenchList.Items.Add(item)
+        item = New ListViewItem()
+        item.Text = "*Reserves"
+        ReserveList.Items.Add(item)
 
     End Sub
 

@@ -51,16 +51,6 @@ Partial Public Class CreateDATForm
         ReDim playerPutOutsByPosition(9)
         isPitcher = False
 
-        Dim playerLoop As Integer
-        For playerLoop = 0 To 11
-            playerGamesByPosition1B(playerLoop) = 0
-        Next
-
-        For playerLoop = 0 To 9
-            playerErrorsByPosition(playerLoop) = 0
-            playerAssistsByPosition(playerLoop) = 0
-            playerPutOutsByPosition(playerLoop) = 0
-        Next
         Try
             Dim iBatter As Integer
             For iBatter = 0 To ds.Tables("Batting").Rows.Count - 1
@@ -71,6 +61,17 @@ Partial Public Class CreateDATForm
                 batterLine = New ListViewItem()
 
                 isPitcher = False
+                ' Each batter starts from zero: one with no fielding row gets none of the last one's.
+                Dim playerLoop As Integer
+                For playerLoop = 0 To 11
+                    playerGamesByPosition1B(playerLoop) = 0
+                Next
+
+                For playerLoop = 0 To 9
+                    playerErrorsByPosition(playerLoop) = 0
+                    playerAssistsByPosition(playerLoop) = 0
+                    playerPutOutsByPosition(playerLoop) = 0
+                Next
 
                 For iFielding = 0 To ds.Tables("Fielding").Rows.Count - 1
 
@@ -419,7 +420,7 @@ Partial Public Class CreateDATForm
         Dim strOut As String = ""
 
 
-        strOut = Format(pPos, "      00 ")
+        strOut = Format(CInt(pPos), "      00 ")
         ' StrDup raises an error on a negative count. So a name longer than 18 characters, or a
         ' value wider than its column (1000 or more at-bats, for instance), stops the load.
         strOut &= pName & StrDup(18 - pName.Length, " ")
@@ -436,14 +437,14 @@ Partial Public Class CreateDATForm
 
         Dim strOut As String
         If pAB > 0 Then
-            strOut = Format(pPos, "      00 ")
+            strOut = Format(CInt(pPos), "      00 ")
             strOut &= pName & StrDup(18 - pName.Length, " ")
             strOut &= StrDup(3 - CStr(inn).Length, " ") & Format(inn, "##0") & StrDup(4 - CStr(h).Length, " ") & Format(h, "##0") & StrDup(4 - CStr(b2).Length, " ") & Format(b2, "##0") & StrDup(4 - CStr(b3).Length, " ") & Format(b3, "##0") & StrDup(4 - CStr(hr).Length, " ") & Format(hr, "##0") & StrDup(4 - CStr(bb).Length, " ") & Format(bb, "##0") & StrDup(4 - CStr(so).Length, " ") & Format(so, "##0")
             strOut = strOut & StrDup(4 - era.Length, " ") & era
             strOut = strOut & " " & pThrows
             strOut = strOut & StrDup(4 - CStr(w).Length, " ") & Format(w, "##0") & StrDup(3 - CStr(l).Length, " ") & Format(l, "##0") & StrDup(3 - CStr(s).Length, " ") & Format(s, "##0") & StrDup(4 - CStr(g).Length, " ") & Format(g, "##0") & StrDup(4 - CStr(st).Length, " ") & Format(st, "##0") & StrDup(7 - CStr(pAB).Length, " ") & Format(pAB, "##0") & StrDup(4 - CStr(pH).Length, " ") & Format(pH, "##0") & StrDup(3 - CStr(pHR).Length, " ") & Format(pHR, "##0") & StrDup(4 - CStr(pBB).Length, " ") & Format(pBB, "##0") & StrDup(4 - CStr(pSO).Length, " ") & Format(pSO, "##0")
         Else
-            strOut = Format(pPos, "      00 ")
+            strOut = Format(CInt(pPos), "      00 ")
             strOut &= pName & StrDup(18 - pName.Length, " ")
             strOut &= StrDup(3 - CStr(inn).Length, " ") & Format(inn, "##0") & StrDup(4 - CStr(h).Length, " ") & Format(h, "##0") & StrDup(4 - CStr(b2).Length, " ") & Format(b2, "##0") & StrDup(4 - CStr(b3).Length, " ") & Format(b3, "##0") & StrDup(4 - CStr(hr).Length, " ") & Format(hr, "##0") & StrDup(4 - CStr(bb).Length, " ") & Format(bb, "##0") & StrDup(4 - CStr(so).Length, " ") & Format(so, "##0")
             strOut = strOut & StrDup(4 - era.Length, " ") & era

@@ -73,39 +73,40 @@ Partial Public Class CreateDATForm
 		myAdapter.Fill(myDataSet, "Pitching")
 		myAdapter.Dispose()
 
-		playerDEFRF = ""
-		playerDEFAB = ""
-		playerGames = ""
-		totalGamesPlayedByPos(0) = 0
-		totalGamesPlayedByPos(1) = 0
-		totalGamesPlayedByPos(2) = 0
-		totalGamesPlayedByPos(3) = 0
-		totalGamesPlayedByPos(4) = 0
-		totalGamesPlayedByPos(5) = 0
-		totalGamesPlayedByPos(6) = 0
-		totalGamesPlayedByPos(7) = 0
-		totalGamesPlayedByPos(8) = 0
-		totalGamesPlayedByPos(9) = 0
-		totalGamesPlayedByPos(10) = 0
-		totalGamesPlayedByPos(11) = 0
-		For ii = 0 To 9
-			totalErrorsByPos(ii) = 0
-			totalAssistsByPos(ii) = 0
-			totalPutOutsByPos(ii) = 0
-		Next
-		playerPosition = ""
-		pitcherERA = 0
-		pitcherIPs = 0
-		pitcherAB = 0
-		pitcherHits = 0
-		pitcherHRs = 0
-		pitcherBBs = 0
-		pitcher3Rds = 0
-		pitcherKs = 0
-
 		Try
 			For i As Integer = 0 To myDataSet.Tables("Pitching").Rows.Count - 1
 				newItem = New ListViewItem
+				' Each pitcher starts from zero, so one with no fielding or batting row gets none of
+				' the last one's figures.
+				playerDEFRF = ""
+				playerDEFAB = ""
+				playerGames = ""
+				totalGamesPlayedByPos(0) = 0
+				totalGamesPlayedByPos(1) = 0
+				totalGamesPlayedByPos(2) = 0
+				totalGamesPlayedByPos(3) = 0
+				totalGamesPlayedByPos(4) = 0
+				totalGamesPlayedByPos(5) = 0
+				totalGamesPlayedByPos(6) = 0
+				totalGamesPlayedByPos(7) = 0
+				totalGamesPlayedByPos(8) = 0
+				totalGamesPlayedByPos(9) = 0
+				totalGamesPlayedByPos(10) = 0
+				totalGamesPlayedByPos(11) = 0
+				For ii = 0 To 9
+					totalErrorsByPos(ii) = 0
+					totalAssistsByPos(ii) = 0
+					totalPutOutsByPos(ii) = 0
+				Next
+				playerPosition = ""
+				pitcherERA = 0
+				pitcherIPs = 0
+				pitcherAB = 0
+				pitcherHits = 0
+				pitcherHRs = 0
+				pitcherBBs = 0
+				pitcher3Rds = 0
+				pitcherKs = 0
 
 				' Fielding rows are matched to the pitcher by exact name text, and the last
 				' matching row wins. Twelve game columns are read but only ten each for errors,

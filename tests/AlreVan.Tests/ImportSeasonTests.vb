@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports Mono.Data.Sqlite
 
 Public Class ImportSeasonTests
@@ -6,14 +5,7 @@ Public Class ImportSeasonTests
     <Fact>
     Public Sub ImportFillsTheFourTablesFromTheStatFiles()
         Dim folder As String = TestFolder()
-        mdbDir = folder
-        Dim sts As String = WriteSeason(folder)
-        Dim form As New ImportSeasonForm
-        form.Show()
-        SetField(form, "seasonFile", Path.GetFileName(sts))
-        SetField(form, "seasonFilePath", folder)
-        form.DatasetNameBox.Text = "1999"
-        form.ImportSeasonButton.PerformClick()
+        Dim form As ImportSeasonForm = ImportSeason(folder)
 
         Assert.Equal("13", form.FldSumRecordLabel.Text)
         Assert.Equal(Color.LightGreen, form.FldSumRecordLabel.BackColor)

@@ -11,4 +11,19 @@ Module TestSupport
     Sub SetField(ByVal target As Object, ByVal name As String, ByVal value As Object)
         target.GetType().GetField(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(target, value)
     End Sub
+
+    ''' <summary>
+    ''' Imports the made-up season with Import New Season into folder, which becomes the database
+    ''' folder: the season database is folder\1999.mdb. Returns the import form, still open.
+    ''' </summary>
+    Function ImportSeason(ByVal folder As String) As ImportSeasonForm
+        mdbDir = folder
+        Dim form As New ImportSeasonForm
+        form.Show()
+        SetField(form, "seasonFile", Path.GetFileName(WriteSeason(folder)))
+        SetField(form, "seasonFilePath", folder)
+        form.DatasetNameBox.Text = "1999"
+        form.ImportSeasonButton.PerformClick()
+        Return form
+    End Function
 End Module
