@@ -767,7 +767,7 @@ Partial Public Class CreateWebsiteForm
                 "<TD ALIGN=RIGHT><FONT COLOR=""#" & rnam4 & """>" & lgame(h) & "</FONT></TD>" & _
                 "<TD ALIGN=RIGHT><FONT COLOR=""#" & rnam4 & """>" & rgame(h) & "</FONT></TD>" & _
                 "<TD ALIGN=RIGHT><FONT COLOR=""#" & rnam4 & """>" & Format((lgame(h) / (lgame(h) + rgame(h))), "#.000") & "</FONT></TD>" & _
-                "<TD ALIGN=RIGHT><FONT COLOR=""#" & rnam4 & Format(Hex(StandingsAltDataLineTextColor.B), "00") & """>" & gb(h) & "</FONT></TD>" & _
+                "<TD ALIGN=RIGHT><FONT COLOR=""#" & rnam4 & """>" & gb(h) & "</FONT></TD>" & _
                 "<TD ALIGN=RIGHT><FONT COLOR=""#" & rnam4 & """>(" & lHhruns(h) & "-" & lHvruns(h) & ")</FONT></TD>" & _
                 "<TD ALIGN=RIGHT><FONT COLOR=""#" & rnam4 & """>(" & rHhruns(h) & "-" & rHvruns(h) & ")</FONT></TD>" & _
                 "<TD ALIGN=RIGHT><FONT COLOR=""#" & rnam4 & """>" & lHhits(h) & "</FONT></TD>" & _

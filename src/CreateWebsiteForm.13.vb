@@ -125,7 +125,8 @@ Partial Public Class CreateWebsiteForm
         For RowCtr = 0 To ds.Tables(stat).Rows.Count - 1
             ProgressLabel.Text = "Gathering Teams..."
             System.Windows.Forms.Application.DoEvents()
-            TeamFound = Not TeamGamesTmp
+            TeamFound = False
+            TeamGamesTmp = False
             For VisPos = 0 To TeamGamesCtr - 1
                 If ds.Tables(stat).Rows(RowCtr).Item("Vnam").ToString = TeamGamesName(VisPos) AndAlso ds.Tables(stat).Rows(RowCtr).Item("Vleague").ToString = TeamGamesLeague(VisPos) Then
                     TeamFound = True

@@ -68,7 +68,8 @@ Partial Public Class CreateWebsiteForm
             ProgressLabel.Text = "Gathering Teams..."
             System.Windows.Forms.Application.DoEvents()
 
-            AlreadyInTeams = Not TmAlreadyInTeams
+            AlreadyInTeams = False
+            TmAlreadyInTeams = False
 
             For x = 0 To teams - 1
                 ' A team is matched on name and league together, so the same name in two leagues

@@ -14,7 +14,7 @@ Partial Public Class CreateWebsiteForm
     ''' SetUpColors reads these fields to paint the swatches and preview. If it ran first, the
     ''' screen would keep the old colours.
     ''' </summary>
-    Private Sub ResetDefaultStandingsColors()
+    Private Sub ResetDefaultStandingsColors() Handles ResetStandingsColorsButton.Click
 
         StandingsPageBackColor = DefaultStandingsPageBackColor
         StandingsPageTextColor = DefaultStandingsPageTextColor
@@ -38,7 +38,7 @@ Partial Public Class CreateWebsiteForm
     ''' Same pattern as the Standings reset: the game report's eleven colours are copied from their
     ''' defaults, then the whole screen is repainted.
     ''' </summary>
-    Private Sub ResetDefaultGameReportColors()
+    Private Sub ResetDefaultGameReportColors() Handles ResetGameReportButton.Click
 
         GameReportPageBackColor = DefaultGameReportPageBackColor
         GameReportPageTextColor = DefaultGameReportPageTextColor
@@ -59,7 +59,7 @@ Partial Public Class CreateWebsiteForm
     ''' <summary>
     ''' Batting report only. The other reports' colours are left as they are.
     ''' </summary>
-    Private Sub ResetDefaultBattingReportColors()
+    Private Sub ResetDefaultBattingReportColors() Handles ResetBattingReportButton.Click
 
         BattingReportPageBackColor = DefaultBattingReportPageBackColor
         BattingReportPageTextColor = DefaultBattingReportPageTextColor
@@ -80,7 +80,7 @@ Partial Public Class CreateWebsiteForm
     ''' <summary>
     ''' Pitching report only. The other reports' colours are left as they are.
     ''' </summary>
-    Private Sub ResetDefaultPitchingReportColors()
+    Private Sub ResetDefaultPitchingReportColors() Handles ResetPitchingReportButton.Click
 
         PitchingReportPageBackColor = DefaultPitchingReportPageBackColor
         PitchingReportPageTextColor = DefaultPitchingReportPageTextColor
@@ -101,7 +101,7 @@ Partial Public Class CreateWebsiteForm
     ''' <summary>
     ''' Fielding report only. The other reports' colours are left as they are.
     ''' </summary>
-    Private Sub ResetDefaultFieldingReportColors()
+    Private Sub ResetDefaultFieldingReportColors() Handles ResetFieldingReportButton.Click
 
         FieldingReportPageBackColor = DefaultFieldingReportPageBackColor
         FieldingReportPageTextColor = DefaultFieldingReportPageTextColor
@@ -122,7 +122,7 @@ Partial Public Class CreateWebsiteForm
     ''' <summary>
     ''' Batting leaders report only. It has its own defaults, separate from the batting report's.
     ''' </summary>
-    Private Sub ResetDefaultBattingLeadersReportColors()
+    Private Sub ResetDefaultBattingLeadersReportColors() Handles ResetBattingLeadersReportButton.Click
 
         BattingLeadersReportPageBackColor = DefaultBattingLeadersReportPageBackColor
         BattingLeadersReportPageTextColor = DefaultBattingLeadersReportPageTextColor
@@ -143,7 +143,7 @@ Partial Public Class CreateWebsiteForm
     ''' <summary>
     ''' Pitching leaders report only. It has its own defaults, separate from the pitching report's.
     ''' </summary>
-    Private Sub ResetDefaultPitchingLeadersReportColors()
+    Private Sub ResetDefaultPitchingLeadersReportColors() Handles ResetPitchingLeadersReportButton.Click
 
         PitchingLeadersReportPageBackColor = DefaultPitchingLeadersReportPageBackColor
         PitchingLeadersReportPageTextColor = DefaultPitchingLeadersReportPageTextColor

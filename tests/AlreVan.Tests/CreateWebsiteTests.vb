@@ -1,0 +1,67 @@
+Imports System.Text.RegularExpressions
+
+Public Class CreateWebsiteTests
+
+    ''' <summary>Opens Website Generation on the imported season, as the Data menu does.</summary>
+    Private Shared Function OpenWebsiteForm() As CreateWebsiteForm
+        homeForm.Show()
+        ImportSeason(TestFolder()).Close()
+        webDir = TestFolder()
+        Dim form As New CreateWebsiteForm With {.MdiParent = homeForm, .ssnFile = "1999.mdb", .dbpath = mdbDir & "1999.mdb"}
+        form.Show()
+        Return form
+    End Function
+
+    ''' <summary>A page's text without its tags, with white space folded.</summary>
+    Private Shared Function PageText(ByVal page As String) As String
+        Return Regex.Replace(Regex.Replace(File.ReadAllText(webDir & page), "<[^>]*>", " "), "\s+", " ")
+    End Function
+
+    <Fact>
+    Public Sub GenerateWritesEveryTeamsPagesWithTheSeasonsFigures()
+        Dim form As CreateWebsiteForm = OpenWebsiteForm()
+        form.GenerateButton.PerformClick()
+        form.Close()
+
+        ' Bears are the home team twice, and every team still gets its four pages.
+        For Each team In {"Tigers", "Bears", "Lions", "Hawks", "Wolves"}
+            For Each page In {".html", "-Batting.html", "-Pitching.html", "-Fielding.html"}
+                Assert.True(File.Exists(webDir & team.PadRight(12) & page), team & page)
+            Next
+        Next
+        Dim index As String = File.ReadAllText(webDir & "index.html")
+        For Each link As Match In Regex.Matches(index, "HREF=""([^""]+)""")
+            Assert.True(File.Exists(webDir & link.Groups(1).Value), link.Value)
+        Next
+        For Each page In Directory.GetFiles(webDir, "*.html")
+            Assert.DoesNotMatch("#[0-9A-F]{7}", File.ReadAllText(page))
+        Next
+        Assert.Contains(" Bears 1 1 .500 .5 (1-1) (0-0) 7 7 ", PageText("index.html"))
+        Assert.Contains(" Bo Baker R 3 100 18 30 49 5 1 4 18 ", PageText("Tigers      -Batting.html"))
+    End Sub
+
+    <Fact>
+    Public Sub EachResetButtonRestoresItsPagesDefaultColours()
+        Dim form As CreateWebsiteForm = OpenWebsiteForm()
+        Dim pages As Control()() = {
+            New Control() {form.ResetStandingsColorsButton, form.StandingsPageColorPanel},
+            New Control() {form.ResetGameReportButton, form.GameReportPageColorPanel},
+            New Control() {form.ResetBattingReportButton, form.BattingReportPageColorPanel},
+            New Control() {form.ResetPitchingReportButton, form.PitchingReportPageColorPanel},
+            New Control() {form.ResetFieldingReportButton, form.FieldingReportPageColorPanel},
+            New Control() {form.ResetBattingLeadersReportButton, form.BattingLeadersReportPageColorPanel},
+            New Control() {form.ResetPitchingLeadersReportButton, form.PitchingLeadersReportPageColorPanel}}
+        For Each page In pages
+            Dim colour As String = page(1).Name.Replace("PageColorPanel", "PageBackColor")
+            SetField(form, colour, Color.Red)
+            form.TabControl1.SelectedTab = page(0).Parent
+            DirectCast(page(0), Button).PerformClick()
+            Dim defaultColour As Color = form.GetType().GetField("Default" & colour, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(form)
+            Assert.NotEqual(Color.Red, defaultColour)
+            Assert.Equal(defaultColour, page(1).BackColor)
+            Assert.Equal(defaultColour, form.GetType().GetField(colour, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(form))
+        Next
+        form.Close()
+    End Sub
+
+End Class
