@@ -1,15 +1,5 @@
 Public Class CreateDATTests
 
-    ''' <summary>Opens Create .DAT Files on the imported season, as the Data menu does.</summary>
-    Private Shared Function OpenDATForm() As CreateDATForm
-        homeForm.Show()
-        ImportSeason(TestFolder()).Close()
-        datDir = TestFolder()
-        Dim form As New CreateDATForm With {.MdiParent = homeForm, .ssnFile = "1999.mdb", .dbpath = mdbDir & "1999.mdb"}
-        form.Show()
-        Return form
-    End Function
-
     Private Shared Sub ChooseTeam(ByVal form As CreateDATForm, ByVal team As String)
         form.TeamsListView.Items.Cast(Of ListViewItem)().Single(Function(i) i.Text.Trim() = team).Selected = True
     End Sub
@@ -21,7 +11,7 @@ Public Class CreateDATTests
 
     <Fact>
     Public Sub StartWritesTheChosenRosterToTheDATFile()
-        Dim form As CreateDATForm = OpenDATForm()
+        Dim form As CreateDATForm = OpenOnSeason(Of CreateDATForm)()
         ChooseTeam(form, "Tigers")
         Move(form.AvailableBattersList, "Bo Baker", form.MakeBatterStarterButton)
         Move(form.AvailableBattersList, "Ed Evans", form.MakeBatterStarterButton)
@@ -52,7 +42,7 @@ Public Class CreateDATTests
 
     <Fact>
     Public Sub ChoosingAnotherTeamStartsTheCountsAgain()
-        Dim form As CreateDATForm = OpenDATForm()
+        Dim form As CreateDATForm = OpenOnSeason(Of CreateDATForm)()
         ChooseTeam(form, "Tigers")
         Move(form.AvailableBattersList, "Bo Baker", form.MakeBatterStarterButton)
         Move(form.AvailableBattersList, "Cy Clark", form.BenchBatterButton)

@@ -2,16 +2,6 @@ Imports System.Text.RegularExpressions
 
 Public Class CreateWebsiteTests
 
-    ''' <summary>Opens Website Generation on the imported season, as the Data menu does.</summary>
-    Private Shared Function OpenWebsiteForm() As CreateWebsiteForm
-        homeForm.Show()
-        ImportSeason(TestFolder()).Close()
-        webDir = TestFolder()
-        Dim form As New CreateWebsiteForm With {.MdiParent = homeForm, .ssnFile = "1999.mdb", .dbpath = mdbDir & "1999.mdb"}
-        form.Show()
-        Return form
-    End Function
-
     ''' <summary>A page's text without its tags, with white space folded.</summary>
     Private Shared Function PageText(ByVal page As String) As String
         Return Regex.Replace(Regex.Replace(File.ReadAllText(webDir & page), "<[^>]*>", " "), "\s+", " ")
@@ -19,7 +9,7 @@ Public Class CreateWebsiteTests
 
     <Fact>
     Public Sub GenerateWritesEveryTeamsPagesWithTheSeasonsFigures()
-        Dim form As CreateWebsiteForm = OpenWebsiteForm()
+        Dim form As CreateWebsiteForm = OpenOnSeason(Of CreateWebsiteForm)()
         form.GenerateButton.PerformClick()
         form.Close()
 
@@ -42,7 +32,7 @@ Public Class CreateWebsiteTests
 
     <Fact>
     Public Sub EachResetButtonRestoresItsPagesDefaultColours()
-        Dim form As CreateWebsiteForm = OpenWebsiteForm()
+        Dim form As CreateWebsiteForm = OpenOnSeason(Of CreateWebsiteForm)()
         Dim pages As Control()() = {
             New Control() {form.ResetStandingsColorsButton, form.StandingsPageColorPanel},
             New Control() {form.ResetGameReportButton, form.GameReportPageColorPanel},

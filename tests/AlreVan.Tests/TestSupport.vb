@@ -26,4 +26,21 @@ Module TestSupport
         form.ImportSeasonButton.PerformClick()
         Return form
     End Function
+
+    ''' <summary>
+    ''' Opens Create .DAT Files or Website Generation on the imported season as the Data menu does,
+    ''' with new .DAT and website folders.
+    ''' </summary>
+    Function OpenOnSeason(Of T As {Form, New})() As T
+        homeForm.Show()
+        ImportSeason(TestFolder()).Close()
+        datDir = TestFolder()
+        webDir = TestFolder()
+        Dim form As Object = New T
+        form.MdiParent = homeForm
+        form.ssnFile = "1999.mdb"
+        form.dbpath = mdbDir & "1999.mdb"
+        form.Show()
+        Return form
+    End Function
 End Module
