@@ -37,17 +37,8 @@ Public Class CreateDATTests
         Assert.Equal({"*PH=park.bmp", "###"}, lines.Skip(7).Take(2))
         Assert.StartsWith("      01 Di Dunn             5   1   0   0   0   0   2   0 R 000", lines(9))
         Assert.Equal("      01 Fu Frost            5   6   0   0   0   2   4 474 L   0  0  0   2   0", lines(10).TrimEnd())
-        form.Close()
-    End Sub
 
-    <Fact>
-    Public Sub ChoosingAnotherTeamStartsTheCountsAgain()
-        Dim form As CreateDATForm = OpenOnSeason(Of CreateDATForm)()
-        ChooseTeam(form, "Tigers")
-        Move(form.AvailableBattersList, "Bo Baker", form.MakeBatterStarterButton)
-        Move(form.AvailableBattersList, "Cy Clark", form.BenchBatterButton)
-        form.AvailablePlayersTab.SelectedIndex = 1
-        Move(form.AvailablePitchersList, "Ace Adams", form.PlacePitcherButton)
+        ' Another team starts its counts again from 0 with its lists.
         ChooseTeam(form, "Lions")
         Assert.Equal({"0", "0", "0"}, {form.StarterTotalLabel.Text, form.TotalBenchLabel.Text, form.PitcherTotalLabel.Text})
         form.Close()
