@@ -222,6 +222,8 @@ Partial Public Class CreateDATForm
 		' A ListViewItem can belong to only one ListView, so a clone goes to the target list while
 		' the original is removed from the source.
 		newPlayer = AvailableBattersList.SelectedItems(0).Clone
+		' Under Mono a clone is also selected like its source, so it arrives unselected here.
+		newPlayer.Selected = False
 		AvailableBattersList.Items.Remove(AvailableBattersList.SelectedItems(0))
 		StartersList.Items.Add(newPlayer)
 
@@ -255,6 +257,7 @@ Partial Public Class CreateDATForm
 
 		newPlayer = New ListViewItem
 		newPlayer = AvailableBattersList.SelectedItems(0).Clone
+		newPlayer.Selected = False
 		AvailableBattersList.Items.Remove(AvailableBattersList.SelectedItems(0))
 		BenchList.Items.Add(newPlayer)
 
@@ -289,6 +292,7 @@ Partial Public Class CreateDATForm
 
 		newPlayer = New ListViewItem
 		newPlayer = AvailablePitchersList.SelectedItems(0).Clone
+		newPlayer.Selected = False
 		AvailablePitchersList.Items.Remove(AvailablePitchersList.SelectedItems(0))
 		PitchersList.Items.Add(newPlayer)
 
@@ -320,6 +324,7 @@ Partial Public Class CreateDATForm
 
 			newPlayer = New ListViewItem
 			newPlayer = AvailableBattersList.SelectedItems(0).Clone
+			newPlayer.Selected = False
 			' The prefix records which list the player came from, so a returned reserve goes back
 			' to the right list. Reserves are not counted against any limit.
 			newPlayer.Text = "B" & newPlayer.Text
@@ -333,6 +338,7 @@ Partial Public Class CreateDATForm
 
 			newPlayer = New ListViewItem
 			newPlayer = AvailablePitchersList.SelectedItems(0).Clone
+			newPlayer.Selected = False
 			newPlayer.Text = "P" & newPlayer.Text
 			AvailablePitchersList.Items.Remove(AvailablePitchersList.SelectedItems(0))
 			ReserveList.Items.Add(newPlayer)
@@ -398,6 +404,7 @@ Partial Public Class CreateDATForm
 
 		newPlayer = New ListViewItem
 		newPlayer = StartersList.SelectedItems(0).Clone
+		newPlayer.Selected = False
 		StartersList.Items.Remove(StartersList.SelectedItems(0))
 		AvailableBattersList.Items.Add(newPlayer)
 
@@ -472,6 +479,7 @@ Partial Public Class CreateDATForm
 
 		newPlayer = New ListViewItem
 		newPlayer = PitchersList.SelectedItems(0).Clone
+		newPlayer.Selected = False
 		PitchersList.Items.Remove(PitchersList.SelectedItems(0))
 		AvailablePitchersList.Items.Add(newPlayer)
 
@@ -543,6 +551,7 @@ Partial Public Class CreateDATForm
 
 		newPlayer = New ListViewItem
 		newPlayer = BenchList.SelectedItems(0).Clone
+		newPlayer.Selected = False
 		BenchList.Items.Remove(BenchList.SelectedItems(0))
 		AvailableBattersList.Items.Add(newPlayer)
 
@@ -611,6 +620,7 @@ Partial Public Class CreateDATForm
 
 		newPlayer = New ListViewItem
 		newPlayer = ReserveList.SelectedItems(0).Clone
+		newPlayer.Selected = False
 		ReserveList.Items.Remove(ReserveList.SelectedItems(0))
 
 		' Any prefix other than "B" sends the player to the pitchers list.
@@ -621,6 +631,8 @@ Partial Public Class CreateDATForm
 			AvailablePitchersList.Items.Add(newPlayer)
 			AvailablePitchersList.Columns(0).Width = -2
 		End If
+		' The prefix has chosen the list, and the player goes back as he was before.
+		newPlayer.Text = newPlayer.Text.Substring(1)
 
 	End Sub
 

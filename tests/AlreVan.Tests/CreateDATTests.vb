@@ -44,4 +44,32 @@ Public Class CreateDATTests
         form.Close()
     End Sub
 
+    <Fact>
+    Public Sub RemoveReturnsThePlayerClickedInTheList()
+        Dim form As CreateDATForm = OpenOnSeason(Of CreateDATForm)()
+        ChooseTeam(form, "Tigers")
+        form.AvailablePlayersTab.SelectedIndex = 1
+        Move(form.AvailablePitchersList, "Ace Adams", form.PlacePitcherButton)
+        Move(form.AvailablePitchersList, "Fu Frost", form.PlacePitcherButton)
+        form.TabControl1.SelectedTab = form.TabPage4
+        Move(form.PitchersList, "Fu Frost", form.ReturnPitcherButton)
+        Assert.Contains("Ace Adams", form.PitchersList.Items(1).Text)
+        Assert.Contains("Fu Frost", form.AvailablePitchersList.Items(1).Text)
+        form.Close()
+    End Sub
+
+    <Fact>
+    Public Sub AReturnedReserveIsWrittenWithoutItsListLetter()
+        Dim form As CreateDATForm = OpenOnSeason(Of CreateDATForm)()
+        ChooseTeam(form, "Tigers")
+        Move(form.AvailableBattersList, "Cy Clark", form.MakeReservePlayerButton)
+        form.TabControl1.SelectedTab = form.TabPage6
+        Move(form.ReserveList, "Cy Clark", form.ReturnReserveButton)
+        Move(form.AvailableBattersList, "Cy Clark", form.BenchBatterButton)
+        form.DATNameBox.Text = "Tigers"
+        form.ButtonStart.PerformClick()
+        Assert.Contains(File.ReadAllLines(datDir & "Tigers.dat"), Function(l) l.StartsWith("      02 Cy Clark "))
+        form.Close()
+    End Sub
+
 End Class
