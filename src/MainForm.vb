@@ -4,7 +4,7 @@ Public Class MainForm
     Dim seasonFile As String = ""
     'Keeps track of folder where database is stored
     Dim seasonFilePath As String = ""
-    Dim xmlPath As String = Application.ExecutablePath.Substring(0, Application.ExecutablePath.Length - 19)
+    Dim xmlPath As String = Application.ExecutablePath.Substring(0, Math.Max(0, Application.ExecutablePath.Length - 19))
 
 	Public Sub New()
 		MyBase.New()

@@ -62,11 +62,11 @@ Partial Public Class ViewSeasonForm
                     ' in the listview; each subsequent column
                     ' is added as a subitem to the main text
                     If int2 = 0 Then
-                        ' Item returns an Object, and this assignment relies on implicit
-                        ' conversion, which Option Strict On would reject.
-                        lstItem.Text = ds.Tables("Stat_Summary").Rows(int1).Item(int2)
+                        ' Item returns an Object; ToString turns a missing value (DBNull)
+                        ' into empty text.
+                        lstItem.Text = ds.Tables("Stat_Summary").Rows(int1).Item(int2).ToString()
                     Else
-                        lstItem.SubItems.Add(ds.Tables("Stat_Summary").Rows(int1).Item(int2))
+                        lstItem.SubItems.Add(ds.Tables("Stat_Summary").Rows(int1).Item(int2).ToString())
                     End If
                 Next
                 DataListView.Items.Add(lstItem)
@@ -91,9 +91,9 @@ Partial Public Class ViewSeasonForm
                     ' in the listview; each subsequent column
                     ' is added as a subitem to the main text
                     If int2 = 0 Then
-                        lstItem.Text = ds.Tables("Batting_Summary").Rows(int1).Item(int2)
+                        lstItem.Text = ds.Tables("Batting_Summary").Rows(int1).Item(int2).ToString()
                     Else
-                        lstItem.SubItems.Add(ds.Tables("Batting_Summary").Rows(int1).Item(int2))
+                        lstItem.SubItems.Add(ds.Tables("Batting_Summary").Rows(int1).Item(int2).ToString())
                     End If
                 Next
                 DataListView.Items.Add(lstItem)
@@ -116,9 +116,9 @@ Partial Public Class ViewSeasonForm
                     ' in the listview; each subsequent column
                     ' is added as a subitem to the main text
                     If int2 = 0 Then
-                        lstItem.Text = ds.Tables("Pitching_Summary").Rows(int1).Item(int2)
+                        lstItem.Text = ds.Tables("Pitching_Summary").Rows(int1).Item(int2).ToString()
                     Else
-                        lstItem.SubItems.Add(ds.Tables("Pitching_Summary").Rows(int1).Item(int2))
+                        lstItem.SubItems.Add(ds.Tables("Pitching_Summary").Rows(int1).Item(int2).ToString())
                     End If
                 Next
                 DataListView.Items.Add(lstItem)
@@ -141,9 +141,9 @@ Partial Public Class ViewSeasonForm
                     ' in the listview; each subsequent column
                     ' is added as a subitem to the main text
                     If int2 = 0 Then
-                        lstItem.Text = ds.Tables("Fielding_Summary").Rows(int1).Item(int2)
+                        lstItem.Text = ds.Tables("Fielding_Summary").Rows(int1).Item(int2).ToString()
                     Else
-                        lstItem.SubItems.Add(ds.Tables("Fielding_Summary").Rows(int1).Item(int2))
+                        lstItem.SubItems.Add(ds.Tables("Fielding_Summary").Rows(int1).Item(int2).ToString())
                     End If
                 Next
                 DataListView.Items.Add(lstItem)

@@ -20,6 +20,30 @@ Public Class ImportSeasonTests
         form.Close()
     End Sub
 
+    <Fact>
+    Public Sub ImportNeedsASeasonAndEndsReadyWhenAStatFileCannotBeOpened()
+        Dim folder As String = TestFolder()
+        mdbDir = folder
+        Dim form As New ImportSeasonForm
+        form.Show()
+        form.DatasetNameBox.Text = "1999"
+        form.ImportSeasonButton.PerformClick()
+        Assert.False(File.Exists(folder & "1999.mdb"))
+
+        ' A folder that stands where the pitching file should be cannot be opened.
+        WriteSeason(folder)
+        File.Delete(folder & "SEASON.STP")
+        Directory.CreateDirectory(folder & "SEASON.STP")
+        SetField(form, "seasonFile", "SEASON.STS")
+        SetField(form, "seasonFilePath", folder)
+        Dim messages As List(Of String) = AnswerMessageBoxes()
+        form.ImportSeasonButton.PerformClick()
+        Assert.StartsWith("Error importing season file " & folder & "SEASON.STS", messages.Single())
+        Assert.Equal("9", form.BatSumRecordLabel.Text)
+        Assert.True(form.ImportSeasonButton.Enabled And form.DatasetNameBox.Enabled)
+        form.Close()
+    End Sub
+
     Private Shared Function Query(ByVal db As SqliteConnection, ByVal sql As String) As Object
         Using command As New SqliteCommand(sql, db)
             Return command.ExecuteScalar()

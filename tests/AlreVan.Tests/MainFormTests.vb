@@ -45,7 +45,8 @@ Public Class MainFormTests
         For Each name In {"Stat_Summary", "Batting_Summary", "Pitching_Summary", "Fielding_Summary"}
             season.Tables.Add(name).Columns.Add(name.Substring(0, 1) & "Nam")
         Next
-        season.Tables("Pitching_Summary").Rows.Add("Kid Kane")
+        season.Tables("Pitching_Summary").Columns.Add("PTmNam")
+        season.Tables("Pitching_Summary").Rows.Add("Kid Kane", "Bears")
         season.Tables("Pitching_Summary").Rows.Add("Lou Lee")
         season.Tables("Batting_Summary").Rows.Add("Gus Gray")
         Dim file As String = TestFolder() & "1999.xml"
@@ -58,6 +59,8 @@ Public Class MainFormTests
         form.RefreshDataButton.PerformClick()
         Assert.Equal("PNam", form.DataListView.Columns(0).Text)
         Assert.Equal({"Kid Kane", "Lou Lee"}, form.DataListView.Items.Cast(Of ListViewItem).Select(Function(i) i.Text))
+        ' Lou Lee's team is missing from the file and shows empty.
+        Assert.Equal({"Bears", ""}, form.DataListView.Items.Cast(Of ListViewItem).Select(Function(i) i.SubItems(1).Text))
         form.Close()
     End Sub
 

@@ -12,6 +12,20 @@ Module TestSupport
         target.GetType().GetField(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(target, value)
     End Sub
 
+    ''' <summary>Closes each message box as it opens while the test runs; returns the texts shown.</summary>
+    Function AnswerMessageBoxes() As List(Of String)
+        Dim shown As New List(Of String)
+        Dim closer As New Timer With {.Interval = 100}
+        AddHandler closer.Tick, Sub()
+                                    For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Name = "MessageBoxForm").ToList()
+                                        shown.Add(box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box))
+                                        box.Close()
+                                    Next
+                                End Sub
+        closer.Start()
+        Return shown
+    End Function
+
     ''' <summary>
     ''' Imports the made-up season with Import New Season into folder, which becomes the database
     ''' folder: the season database is folder\1999.mdb. Returns the import form, still open.
