@@ -25,16 +25,18 @@ Partial Public Class CreateDATForm
 
         Dim connectString As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + mdbDir + ssnFile
 
-        ' DISTINCT gives one list entry per visiting team name.
-        da = New OleDbDataAdapter("SELECT DISTINCT Vnam FROM Stat_Summary", connectString)
+        ' Every game is loaded for the league, division and scores views; the team list takes one
+        ' entry per visiting team name.
+        da = New OleDbDataAdapter("SELECT * FROM Stat_Summary", connectString)
         da.TableMappings.Add("Table", "Stat_Summary")
         ' A failed fill shows the error and loading carries on with the next table, leaving this
         ' table missing or partly filled.
         Try
             da.Fill(ds, "Stat_Summary")
-            For pp = 0 To ds.Tables("Stat_Summary").Rows.Count - 1
+            Dim teams As DataTable = ds.Tables("Stat_Summary").DefaultView.ToTable(True, "Vnam")
+            For pp = 0 To teams.Rows.Count - 1
                 item = New ListViewItem()
-                item.Text = ds.Tables("Stat_Summary").Rows(pp)("Vnam").ToString()
+                item.Text = teams.Rows(pp)("Vnam").ToString()
                 TeamsListView.Items.Add(item)
             Next
         Catch ex As Exception

@@ -678,6 +678,8 @@ Partial Public Class CreateDATForm
 				MsgBox("There are more players selected as starters than allowed.", MsgBoxStyle.Information, "DALTETEC Encyclopedia")
 			End If
 		End If
+		' The starter button follows the new limit, as it does when a starter is added.
+		MakeBatterStarterButton.Enabled = CInt(StarterTotalLabel.Text) < CInt(StarterMaxLabel.Text)
 
 	End Sub
 

@@ -72,4 +72,30 @@ Public Class CreateDATTests
         form.Close()
     End Sub
 
+    <Fact>
+    Public Sub TheDesignatedHitterSetsWhetherAnotherStarterMayBeAdded()
+        Dim form As CreateDATForm = OpenOnSeason(Of CreateDATForm)()
+        ChooseTeam(form, "Tigers")
+        For Each player In {"Bo Baker", "Ed Evans", "Cy Clark", "Di Dunn", "Al Ames", "Bud Bell", "Cal Cobb", "Dee Dent"}
+            Move(form.AvailableBattersList, player, form.MakeBatterStarterButton)
+        Next
+        Assert.True(form.MakeBatterStarterButton.Enabled)
+        form.UseDHCheck.Checked = False
+        Assert.False(form.MakeBatterStarterButton.Enabled)
+        form.UseDHCheck.Checked = True
+        Assert.True(form.MakeBatterStarterButton.Enabled)
+        form.Close()
+    End Sub
+
+    <Fact>
+    Public Sub TheLeagueAndScoresViewsReadEveryColumnOfTheGames()
+        Dim form As CreateDATForm = OpenOnSeason(Of CreateDATForm)()
+        Assert.Equal({"Tigers", "Lions", "Hawks"}, form.TeamsListView.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text.Trim()))
+        form.SelectLeagueButton.PerformClick()
+        form.SelectDivisionButton.PerformClick()
+        form.SelectTeamButton.PerformClick()
+        Assert.Equal({"Vleague", "Vdiv", "Vnam"}, form.DataListView.Columns.Cast(Of ColumnHeader)().Take(3).Select(Function(c) c.Text))
+        form.Close()
+    End Sub
+
 End Class

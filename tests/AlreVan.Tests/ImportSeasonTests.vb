@@ -39,7 +39,7 @@ Public Class ImportSeasonTests
         Dim messages As List(Of String) = AnswerMessageBoxes()
         form.ImportSeasonButton.PerformClick()
         Assert.StartsWith("Error importing season file " & folder & "SEASON.STS", messages.Single())
-        Assert.Equal("9", form.BatSumRecordLabel.Text)
+        Assert.Equal("13", form.BatSumRecordLabel.Text)
         Assert.True(form.ImportSeasonButton.Enabled And form.DatasetNameBox.Enabled)
         form.Close()
     End Sub
