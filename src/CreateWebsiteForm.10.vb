@@ -230,8 +230,8 @@ Partial Public Class CreateWebsiteForm
                 i += 1
 
                 'show progress every 5 games
-                If (i Mod 5) = 0 Then
-                    ProgressLabel.Text = "Processing Box Scores... " & CStr(i) & " Completed"
+                If ((i - 1) Mod 5) = 0 Then
+                    ProgressLabel.Text = "Processing Box Scores... " & CStr(i - 1) & " Completed"
                     Application.DoEvents()
                 End If
 

@@ -406,10 +406,11 @@ Partial Public Class CreateWebsiteForm
                         SumTB = 0
                         SumOuts = 0
                         SumTB = L1BHits + L1B2Bs + L1B3Bs * 2 + L1BHRs * 3
-                        ' Uses the total bases from 345. The second factor weights walks plus HBP
-                        ' at 0.26, and sacrifices plus steals at 0.52.
-                        SumRC = (L1BHits + L1BBBs + L1BBHP + L1BCSs + L1BGDP) * (SumTB + 0.26 * (L1BBBs + L1BBHP) + 0.52 * (L1BSacB + L1BSacF + L1BSBs)) / (L1BABs + L1BBBs + L1BBHP + L1BSacB + L1BSacF)
-                        SumOuts = L1BABs - (L1BHits + L1BCSs + L1BSacB + L1BSacF + L1BGDP)
+                        ' Times on base less caught stealing and double plays, times advancement
+                        ' (total bases, walks plus HBP at 0.26, sacrifices plus steals at 0.52),
+                        ' over chances. Outs are AB less hits, plus CS, sacrifices and double plays.
+                        SumRC = (L1BHits + L1BBBs + L1BBHP - L1BCSs - L1BGDP) * (SumTB + 0.26 * (L1BBBs + L1BBHP) + 0.52 * (L1BSacB + L1BSacF + L1BSBs)) / (L1BABs + L1BBBs + L1BBHP + L1BSacB + L1BSacF)
+                        SumOuts = L1BABs - L1BHits + L1BCSs + L1BSacB + L1BSacF + L1BGDP
                         If SumOuts > 0 Then
                             ' Runs created per out, scaled by 27 outs, the outs in a nine-inning
                             ' game.
@@ -479,7 +480,7 @@ Partial Public Class CreateWebsiteForm
                         "<TD ALIGN=RIGHT><FONT COLOR=""#" & AltDataLineTextColor & """>" & L1B3Bs & "</FONT></TD>" & _
                         "<TD ALIGN=RIGHT><FONT COLOR=""#" & AltDataLineTextColor & """>" & L1BHRs & "</FONT></TD>" & _
                         "<TD ALIGN=RIGHT><FONT COLOR=""#" & AltDataLineTextColor & """>" & L1BRBIs & "</FONT></TD>" & _
-                        "<TD ALIGN=RIGHT><FONT COLOR=""#" & AltDataLineTextColor & """>" & L1BSacB + L1BSacF & "</FONT></TD>" & _
+                        "<TD ALIGN=RIGHT><FONT COLOR=""#" & AltDataLineTextColor & """>" & L1BSacB & "</FONT></TD>" & _
                         "<TD ALIGN=RIGHT><FONT COLOR=""#" & AltDataLineTextColor & """>" & L1BSacF & "</FONT></TD>" & _
                         "<TD ALIGN=RIGHT><FONT COLOR=""#" & AltDataLineTextColor & """>" & L1BBHP & "</FONT></TD>" & _
                         "<TD ALIGN=RIGHT><FONT COLOR=""#" & AltDataLineTextColor & """>" & L1BBBs & "</FONT></TD>" & _
@@ -510,7 +511,7 @@ Partial Public Class CreateWebsiteForm
                         "<TD ALIGN=RIGHT><FONT COLOR=""#" & DataLineTextColor & """>" & L1B3Bs & "</FONT></TD>" & _
                         "<TD ALIGN=RIGHT><FONT COLOR=""#" & DataLineTextColor & """>" & L1BHRs & "</FONT></TD>" & _
                         "<TD ALIGN=RIGHT><FONT COLOR=""#" & DataLineTextColor & """>" & L1BRBIs & "</FONT></TD>" & _
-                        "<TD ALIGN=RIGHT><FONT COLOR=""#" & DataLineTextColor & """>" & L1BSacB + L1BSacF & "</FONT></TD>" & _
+                        "<TD ALIGN=RIGHT><FONT COLOR=""#" & DataLineTextColor & """>" & L1BSacB & "</FONT></TD>" & _
                         "<TD ALIGN=RIGHT><FONT COLOR=""#" & DataLineTextColor & """>" & L1BSacF & "</FONT></TD>" & _
                         "<TD ALIGN=RIGHT><FONT COLOR=""#" & DataLineTextColor & """>" & L1BBHP & "</FONT></TD>" & _
                         "<TD ALIGN=RIGHT><FONT COLOR=""#" & DataLineTextColor & """>" & L1BBBs & "</FONT></TD>" & _
@@ -868,8 +869,8 @@ Partial Public Class CreateWebsiteForm
                 TeamTB = 0
                 TeamOuts = 0
                 TeamTB = TBHits(TeamCtr) + TB2Bs(TeamCtr) + TB3Bs(TeamCtr) * 2 + TBHRs(TeamCtr) * 3
-                TeamRC = (TBHits(TeamCtr) + TBBBs(TeamCtr) + TBBHP(TeamCtr) + TBCSs(TeamCtr) + TBGDP(TeamCtr)) * (TeamTB + 0.26 * (TBBBs(TeamCtr) + TBBHP(TeamCtr)) + 0.52 * (TBSacB(TeamCtr) + TBSacF(TeamCtr) + TBSBs(TeamCtr))) / (TBABs(TeamCtr) + TBBBs(TeamCtr) + TBBHP(TeamCtr) + TBSacB(TeamCtr) + TBSacF(TeamCtr))
-                TeamOuts = TBABs(TeamCtr) - (TBHits(TeamCtr) + TBCSs(TeamCtr) + TBSacB(TeamCtr) + TBSacF(TeamCtr) + TBGDP(TeamCtr))
+                TeamRC = (TBHits(TeamCtr) + TBBBs(TeamCtr) + TBBHP(TeamCtr) - TBCSs(TeamCtr) - TBGDP(TeamCtr)) * (TeamTB + 0.26 * (TBBBs(TeamCtr) + TBBHP(TeamCtr)) + 0.52 * (TBSacB(TeamCtr) + TBSacF(TeamCtr) + TBSBs(TeamCtr))) / (TBABs(TeamCtr) + TBBBs(TeamCtr) + TBBHP(TeamCtr) + TBSacB(TeamCtr) + TBSacF(TeamCtr))
+                TeamOuts = TBABs(TeamCtr) - TBHits(TeamCtr) + TBCSs(TeamCtr) + TBSacB(TeamCtr) + TBSacF(TeamCtr) + TBGDP(TeamCtr)
                 If TeamOuts > 0 Then
                     RC27 = TeamRC / TeamOuts * 27
                 Else
@@ -900,7 +901,7 @@ Partial Public Class CreateWebsiteForm
                 "<TD ALIGN=RIGHT><FONT COLOR=""#" & AltDataLineTextColor & """>" & TB3Bs(TeamCtr) & "</FONT></TD>" & _
                 "<TD ALIGN=RIGHT><FONT COLOR=""#" & AltDataLineTextColor & """>" & TBHRs(TeamCtr) & "</FONT></TD>" & _
                 "<TD ALIGN=RIGHT><FONT COLOR=""#" & AltDataLineTextColor & """>" & TBRBIs(TeamCtr) & "</FONT></TD>" & _
-                "<TD ALIGN=RIGHT><FONT COLOR=""#" & AltDataLineTextColor & """>" & TBSacB(TeamCtr) + TBSacF(TeamCtr) & "</FONT></TD>" & _
+                "<TD ALIGN=RIGHT><FONT COLOR=""#" & AltDataLineTextColor & """>" & TBSacB(TeamCtr) & "</FONT></TD>" & _
                 "<TD ALIGN=RIGHT><FONT COLOR=""#" & AltDataLineTextColor & """>" & TBSacF(TeamCtr) & "</FONT></TD>" & _
                 "<TD ALIGN=RIGHT><FONT COLOR=""#" & AltDataLineTextColor & """>" & TBBHP(TeamCtr) & "</FONT></TD>" & _
                 "<TD ALIGN=RIGHT><FONT COLOR=""#" & AltDataLineTextColor & """>" & TBBBs(TeamCtr) & "</FONT></TD>" & _
@@ -931,7 +932,7 @@ Partial Public Class CreateWebsiteForm
                 "<TD ALIGN=RIGHT><FONT COLOR=""#" & DataLineTextColor & """>" & TB3Bs(TeamCtr) & "</FONT></TD>" & _
                 "<TD ALIGN=RIGHT><FONT COLOR=""#" & DataLineTextColor & """>" & TBHRs(TeamCtr) & "</FONT></TD>" & _
                 "<TD ALIGN=RIGHT><FONT COLOR=""#" & DataLineTextColor & """>" & TBRBIs(TeamCtr) & "</FONT></TD>" & _
-                "<TD ALIGN=RIGHT><FONT COLOR=""#" & DataLineTextColor & """>" & TBSacB(TeamCtr) + TBSacF(TeamCtr) & "</FONT></TD>" & _
+                "<TD ALIGN=RIGHT><FONT COLOR=""#" & DataLineTextColor & """>" & TBSacB(TeamCtr) & "</FONT></TD>" & _
                 "<TD ALIGN=RIGHT><FONT COLOR=""#" & DataLineTextColor & """>" & TBSacF(TeamCtr) & "</FONT></TD>" & _
                 "<TD ALIGN=RIGHT><FONT COLOR=""#" & DataLineTextColor & """>" & TBBHP(TeamCtr) & "</FONT></TD>" & _
                 "<TD ALIGN=RIGHT><FONT COLOR=""#" & DataLineTextColor & """>" & TBBBs(TeamCtr) & "</FONT></TD>" & _

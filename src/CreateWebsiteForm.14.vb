@@ -271,17 +271,17 @@ Partial Public Class CreateWebsiteForm
                     zbs(ctr) += pbs
                     zbf(ctr) += pbf
 
-                    ' Rates divide by ip, the displayed value, so 44.7 is used rather than 44
-                    ' 2/3. Example with 10 ER, 40 SO, 50 H, 20 BB, 5 HB and 250 BF at 44.7:
-                    ' ERA 90 / 44.7 = 2.01, SO/9 40 / 44.7 * 9 = 8.1, Opp BA 50 / 225 = .222,
-                    ' WHIP 70 / 44.7 = 1.57. Double division does not throw, so an ip of 0
-                    ' gives a non-finite value that Format writes as text.
-                    eraavg = Format((per * 9) / ip, "##0.00")
-                    so9avg = Format((pso / ip * 9), "###.0")
+                    ' Rates divide by the true innings, so 44 2/3 is used rather than the
+                    ' displayed 44.7. Example with 10 ER, 40 SO, 50 H, 20 BB, 5 HB and 250 BF:
+                    ' ERA 90 / 44.667 = 2.01, SO/9 40 / 44.667 * 9 = 8.1, Opp BA 50 / 225 = .222,
+                    ' WHIP 70 / 44.667 = 1.57. Double division does not throw, so no innings
+                    ' give a non-finite value that Format writes as text.
+                    eraavg = Format((per * 9) / (pinn + p3rd / 3), "##0.00")
+                    so9avg = Format((pso / (pinn + p3rd / 3) * 9), "###.0")
                     ' The denominator is batters faced minus walks and hit batters. "#.000"
                     ' prints no leading zero, so .222 rather than 0.222.
                     teambattingavgop = Format((ph / (pbf - pbb - phb)), "#.000")
-                    teamwhip = Format((ph + pbb) / ip, "##0.00")
+                    teamwhip = Format((ph + pbb) / (pinn + p3rd / 3), "##0.00")
                     If pitchinga Then
                         ' Double values are concatenated with the current culture's
                         ' formatting, so under a comma-decimal culture ip shows as 44,7.
@@ -331,21 +331,20 @@ Partial Public Class CreateWebsiteForm
             End If
             ip = ip + (ipf / 10)
 
-            ' Team rates divide by zinn, the summed whole innings, and the IP column prints
-            ' zinn as well. A team whose zinn is 0 gets non-finite rates rather than an
-            ' exception.
-            eraavg = Format((zer(nCtr) * 9) / zinn(nCtr), "##0.00")
-            so9avg = Format((zso(nCtr) / zinn(nCtr) * 9), "###.0")
+            ' Team rates divide by the summed innings and thirds, and the IP column prints
+            ' ip. A team with no innings gets non-finite rates rather than an exception.
+            eraavg = Format((zer(nCtr) * 9) / (zinn(nCtr) + z3rd(nCtr) / 3), "##0.00")
+            so9avg = Format((zso(nCtr) / (zinn(nCtr) + z3rd(nCtr) / 3) * 9), "###.0")
             ' This is the same Opp BA rule as for each pitcher, applied to team sums. If
             ' batters faced equals walks plus hit batters, the value is non-finite.
             teambattingavgop = Format((zh(nCtr) / (zbf(nCtr) - zbb(nCtr) - zhb(nCtr))), "#.000")
-            teamwhip = Format((zh(nCtr) + zbb(nCtr)) / zinn(nCtr), "##0.00")
+            teamwhip = Format((zh(nCtr) + zbb(nCtr)) / (zinn(nCtr) + z3rd(nCtr) / 3), "##0.00")
             If pitchinga Then
                 ' Each team name links to the page named after the team with ".html" in the
                 ' same folder.
-                PrintLine(file, "<TR BGCOLOR=""#" & odbackcolor & """><TD><FONT COLOR=""#" & odtextcolor & """><A HREF=""" & sTeamNames(nCtr) & ".html"">" & sTeamNames(nCtr) & "</A></FONT></TD><TD ALIGN=RIGHT><FONT COLOR=""#" & odtextcolor & """>" & zwin(nCtr) & "</FONT></TD><TD ALIGN=RIGHT><FONT COLOR=""#" & odtextcolor & """>" & zloss(nCtr) & "</FONT></TD><TD ALIGN=RIGHT><FONT COLOR=""#" & odtextcolor & """>" & zsave(nCtr) & "</FONT></TD><TD ALIGN=RIGHT><FONT COLOR=""#" & odtextcolor & """>" & zbs(nCtr) & "</FONT></TD><TD ALIGN=RIGHT><FONT COLOR=""#" & odtextcolor & """>" & eraavg & "</FONT></TD><TD ALIGN=RIGHT><FONT COLOR=""#" & odtextcolor & """>" & zg(nCtr) & "</FONT></TD><TD ALIGN=RIGHT><FONT COLOR=""#" & odtextcolor & """>" & zgs(nCtr) & "</FONT></TD><TD ALIGN=RIGHT><FONT COLOR=""#" & odtextcolor & """>" & zcg(nCtr) & "</FONT></TD><TD ALIGN=RIGHT><FONT COLOR=""#" & odtextcolor & """>" & zshut(nCtr) & "</FONT></TD><TD ALIGN=RIGHT><FONT COLOR=""#" & odtextcolor & """>" & zinn(nCtr) & "</FONT></TD><TD ALIGN=RIGHT><FONT COLOR=""#" & odtextcolor & """>" & zh(nCtr) & "</FONT></TD><TD ALIGN=RIGHT><FONT COLOR=""#" & odtextcolor & """>" & zr(nCtr) & "</FONT></TD><TD ALIGN=RIGHT><FONT COLOR=""#" & odtextcolor & """>" & zer(nCtr) & "</FONT></TD><TD ALIGN=RIGHT><FONT COLOR=""#" & odtextcolor & """>" & zhr(nCtr) & "</FONT></TD><TD ALIGN=RIGHT><FONT COLOR=""#" & odtextcolor & """>" & zhb(nCtr) & "</FONT></TD><TD ALIGN=RIGHT><FONT COLOR=""#" & odtextcolor & """>" & zbb(nCtr) & "</FONT></TD><TD ALIGN=RIGHT><FONT COLOR=""#" & odtextcolor & """>" & zso(nCtr) & "</FONT></TD><TD ALIGN=RIGHT><FONT COLOR=""#" & odtextcolor & """>" & so9avg & "</FONT></TD><TD ALIGN=RIGHT><FONT COLOR=""#" & odtextcolor & """>" & teambattingavgop & "</FONT></TD><TD ALIGN=RIGHT><FONT COLOR=""#" & odtextcolor & """>" & teamwhip & "</FONT></TD></TR>")
+                PrintLine(file, "<TR BGCOLOR=""#" & odbackcolor & """><TD><FONT COLOR=""#" & odtextcolor & """><A HREF=""" & sTeamNames(nCtr) & ".html"">" & sTeamNames(nCtr) & "</A></FONT></TD><TD ALIGN=RIGHT><FONT COLOR=""#" & odtextcolor & """>" & zwin(nCtr) & "</FONT></TD><TD ALIGN=RIGHT><FONT COLOR=""#" & odtextcolor & """>" & zloss(nCtr) & "</FONT></TD><TD ALIGN=RIGHT><FONT COLOR=""#" & odtextcolor & """>" & zsave(nCtr) & "</FONT></TD><TD ALIGN=RIGHT><FONT COLOR=""#" & odtextcolor & """>" & zbs(nCtr) & "</FONT></TD><TD ALIGN=RIGHT><FONT COLOR=""#" & odtextcolor & """>" & eraavg & "</FONT></TD><TD ALIGN=RIGHT><FONT COLOR=""#" & odtextcolor & """>" & zg(nCtr) & "</FONT></TD><TD ALIGN=RIGHT><FONT COLOR=""#" & odtextcolor & """>" & zgs(nCtr) & "</FONT></TD><TD ALIGN=RIGHT><FONT COLOR=""#" & odtextcolor & """>" & zcg(nCtr) & "</FONT></TD><TD ALIGN=RIGHT><FONT COLOR=""#" & odtextcolor & """>" & zshut(nCtr) & "</FONT></TD><TD ALIGN=RIGHT><FONT COLOR=""#" & odtextcolor & """>" & ip & "</FONT></TD><TD ALIGN=RIGHT><FONT COLOR=""#" & odtextcolor & """>" & zh(nCtr) & "</FONT></TD><TD ALIGN=RIGHT><FONT COLOR=""#" & odtextcolor & """>" & zr(nCtr) & "</FONT></TD><TD ALIGN=RIGHT><FONT COLOR=""#" & odtextcolor & """>" & zer(nCtr) & "</FONT></TD><TD ALIGN=RIGHT><FONT COLOR=""#" & odtextcolor & """>" & zhr(nCtr) & "</FONT></TD><TD ALIGN=RIGHT><FONT COLOR=""#" & odtextcolor & """>" & zhb(nCtr) & "</FONT></TD><TD ALIGN=RIGHT><FONT COLOR=""#" & odtextcolor & """>" & zbb(nCtr) & "</FONT></TD><TD ALIGN=RIGHT><FONT COLOR=""#" & odtextcolor & """>" & zso(nCtr) & "</FONT></TD><TD ALIGN=RIGHT><FONT COLOR=""#" & odtextcolor & """>" & so9avg & "</FONT></TD><TD ALIGN=RIGHT><FONT COLOR=""#" & odtextcolor & """>" & teambattingavgop & "</FONT></TD><TD ALIGN=RIGHT><FONT COLOR=""#" & odtextcolor & """>" & teamwhip & "</FONT></TD></TR>")
             Else
-                PrintLine(file, "<TR BGCOLOR=""#" & edbackcolor & """><TD><FONT COLOR=""#" & edtextcolor & """><A HREF=""" & sTeamNames(nCtr) & ".html"">" & sTeamNames(nCtr) & "</A></FONT></TD><TD ALIGN=RIGHT><FONT COLOR=""#" & edtextcolor & """>" & zwin(nCtr) & "</FONT></TD><TD ALIGN=RIGHT><FONT COLOR=""#" & edtextcolor & """>" & zloss(nCtr) & "</FONT></TD><TD ALIGN=RIGHT><FONT COLOR=""#" & edtextcolor & """>" & zsave(nCtr) & "</FONT></TD><TD ALIGN=RIGHT><FONT COLOR=""#" & edtextcolor & """>" & zbs(nCtr) & "</FONT></TD><TD ALIGN=RIGHT><FONT COLOR=""#" & edtextcolor & """>" & eraavg & "</FONT></TD><TD ALIGN=RIGHT><FONT COLOR=""#" & edtextcolor & """>" & zg(nCtr) & "</FONT></TD><TD ALIGN=RIGHT><FONT COLOR=""#" & edtextcolor & """>" & zgs(nCtr) & "</FONT></TD><TD ALIGN=RIGHT><FONT COLOR=""#" & edtextcolor & """>" & zcg(nCtr) & "</FONT></TD><TD ALIGN=RIGHT><FONT COLOR=""#" & edtextcolor & """>" & zshut(nCtr) & "</FONT></TD><TD ALIGN=RIGHT><FONT COLOR=""#" & edtextcolor & """>" & zinn(nCtr) & "</FONT></TD><TD ALIGN=RIGHT><FONT COLOR=""#" & edtextcolor & """>" & zh(nCtr) & "</FONT></TD><TD ALIGN=RIGHT><FONT COLOR=""#" & edtextcolor & """>" & zr(nCtr) & "</FONT></TD><TD ALIGN=RIGHT><FONT COLOR=""#" & edtextcolor & """>" & zer(nCtr) & "</FONT></TD><TD ALIGN=RIGHT><FONT COLOR=""#" & edtextcolor & """>" & zhr(nCtr) & "</FONT></TD><TD ALIGN=RIGHT><FONT COLOR=""#" & edtextcolor & """>" & zhb(nCtr) & "</FONT></TD><TD ALIGN=RIGHT><FONT COLOR=""#" & edtextcolor & """>" & zbb(nCtr) & "</FONT></TD><TD ALIGN=RIGHT><FONT COLOR=""#" & edtextcolor & """>" & zso(nCtr) & "</FONT></TD><TD ALIGN=RIGHT><FONT COLOR=""#" & edtextcolor & """>" & so9avg & "</FONT></TD><TD ALIGN=RIGHT><FONT COLOR=""#" & edtextcolor & """>" & teambattingavgop & "</FONT></TD><TD ALIGN=RIGHT><FONT COLOR=""#" & edtextcolor & """>" & teamwhip & "</FONT></TD></TR>")
+                PrintLine(file, "<TR BGCOLOR=""#" & edbackcolor & """><TD><FONT COLOR=""#" & edtextcolor & """><A HREF=""" & sTeamNames(nCtr) & ".html"">" & sTeamNames(nCtr) & "</A></FONT></TD><TD ALIGN=RIGHT><FONT COLOR=""#" & edtextcolor & """>" & zwin(nCtr) & "</FONT></TD><TD ALIGN=RIGHT><FONT COLOR=""#" & edtextcolor & """>" & zloss(nCtr) & "</FONT></TD><TD ALIGN=RIGHT><FONT COLOR=""#" & edtextcolor & """>" & zsave(nCtr) & "</FONT></TD><TD ALIGN=RIGHT><FONT COLOR=""#" & edtextcolor & """>" & zbs(nCtr) & "</FONT></TD><TD ALIGN=RIGHT><FONT COLOR=""#" & edtextcolor & """>" & eraavg & "</FONT></TD><TD ALIGN=RIGHT><FONT COLOR=""#" & edtextcolor & """>" & zg(nCtr) & "</FONT></TD><TD ALIGN=RIGHT><FONT COLOR=""#" & edtextcolor & """>" & zgs(nCtr) & "</FONT></TD><TD ALIGN=RIGHT><FONT COLOR=""#" & edtextcolor & """>" & zcg(nCtr) & "</FONT></TD><TD ALIGN=RIGHT><FONT COLOR=""#" & edtextcolor & """>" & zshut(nCtr) & "</FONT></TD><TD ALIGN=RIGHT><FONT COLOR=""#" & edtextcolor & """>" & ip & "</FONT></TD><TD ALIGN=RIGHT><FONT COLOR=""#" & edtextcolor & """>" & zh(nCtr) & "</FONT></TD><TD ALIGN=RIGHT><FONT COLOR=""#" & edtextcolor & """>" & zr(nCtr) & "</FONT></TD><TD ALIGN=RIGHT><FONT COLOR=""#" & edtextcolor & """>" & zer(nCtr) & "</FONT></TD><TD ALIGN=RIGHT><FONT COLOR=""#" & edtextcolor & """>" & zhr(nCtr) & "</FONT></TD><TD ALIGN=RIGHT><FONT COLOR=""#" & edtextcolor & """>" & zhb(nCtr) & "</FONT></TD><TD ALIGN=RIGHT><FONT COLOR=""#" & edtextcolor & """>" & zbb(nCtr) & "</FONT></TD><TD ALIGN=RIGHT><FONT COLOR=""#" & edtextcolor & """>" & zso(nCtr) & "</FONT></TD><TD ALIGN=RIGHT><FONT COLOR=""#" & edtextcolor & """>" & so9avg & "</FONT></TD><TD ALIGN=RIGHT><FONT COLOR=""#" & edtextcolor & """>" & teambattingavgop & "</FONT></TD><TD ALIGN=RIGHT><FONT COLOR=""#" & edtextcolor & """>" & teamwhip & "</FONT></TD></TR>")
             End If
         Next
         PrintLine(file, "</TABLE>")

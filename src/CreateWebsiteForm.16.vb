@@ -65,10 +65,10 @@ Partial Public Class CreateWebsiteForm
         SQL(0) = "SELECT BNam, BHits, B2Bs, B3Bs, BHRs, BABs, BTmNam FROM Batting_Summary ORDER BY BABs DESC, BNam ASC"
         SQL(1) = "SELECT BNam, BHits, B2Bs, B3Bs, BHRs, BRuns, BTmNam FROM Batting_Summary ORDER BY BRuns DESC, BNam ASC"
         SQL(2) = "SELECT BNam, BRBIs, B2Bs, B3Bs, BHRs, BHits, BTmNam FROM Batting_Summary ORDER BY BHits DESC, BNam ASC"
-        ' Total bases here is BHits + 2×B2Bs + 3×B3Bs + 4×BHRs. For 150 hits, 30 doubles, 5
-        ' triples and 20 home runs that is 150 + 60 + 15 + 80 = 305. The expression is repeated in
-        ' ORDER BY, so change both copies together.
-        SQL(3) = "SELECT BNam, BHits, B2Bs, B3Bs, BHRs, (BHits+(B2Bs*2)+(B3Bs*3)+(BHRs*4)) AS BTB, BTmNam FROM Batting_Summary ORDER BY (BHits+(B2Bs*2)+(B3Bs*3)+(BHRs*4)) DESC, BNam ASC"
+        ' Total bases here is BHits + B2Bs + 2×B3Bs + 3×BHRs, as BHits counts every hit once. For
+        ' 150 hits, 30 doubles, 5 triples and 20 home runs that is 150 + 30 + 10 + 60 = 250. The
+        ' expression is repeated in ORDER BY, so change both copies together.
+        SQL(3) = "SELECT BNam, BHits, B2Bs, B3Bs, BHRs, (BHits+B2Bs+(B3Bs*2)+(BHRs*3)) AS BTB, BTmNam FROM Batting_Summary ORDER BY (BHits+B2Bs+(B3Bs*2)+(BHRs*3)) DESC, BNam ASC"
         SQL(4) = "SELECT BNam, BHits, BRBIs, B3Bs, BHRs, B2Bs, BTmNam FROM Batting_Summary ORDER BY B2Bs DESC, BNam ASC"
         SQL(5) = "SELECT BNam, BHits, B2Bs, BRBIs, BHRs, B3Bs, BTmNam FROM Batting_Summary ORDER BY B3Bs DESC, BNam ASC"
         SQL(6) = "SELECT BNam, BHits, B2Bs, B3Bs, BRBIs, BHRs, BTmNam FROM Batting_Summary ORDER BY BHRs DESC, BNam ASC"
@@ -124,6 +124,8 @@ Partial Public Class CreateWebsiteForm
                 da.Fill(ds)
             Catch ex As Exception
                 MsgBox("Error filling dataset from file " & mdbDir & ssnFile & vbCrLf & vbCrLf & ex.Message, MsgBoxStyle.Critical, "DALTETEC Database")
+                ' A category whose query fails is left out.
+                Continue For
             End Try
 
             reccount = 0
@@ -168,14 +170,14 @@ Partial Public Class CreateWebsiteForm
                     Exit For
                 End If
             Next
+            PrintLine(k, "</TABLE>")
             PrintLine(k, "<BR><BR>")
 
             da.Dispose()
             ds.Dispose()
         Next
 
-        PrintLine(k, "</TABLE>")
-        PrintLine(k, "</FONT><CENTER>")
+        PrintLine(k, "</FONT></CENTER>")
         PrintLine(k, "</BODY>")
         PrintLine(k, "</HTML>")
 
@@ -234,7 +236,7 @@ Partial Public Class CreateWebsiteForm
         SQL(0) = "SELECT BNam, BHits, B2Bs, B3Bs, BHRs, BABs, BTmNam FROM Batting_Summary ORDER BY BABs DESC, BNam ASC"
         SQL(1) = "SELECT BNam, BHits, B2Bs, B3Bs, BHRs, BRuns, BTmNam FROM Batting_Summary ORDER BY BRuns DESC, BNam ASC"
         SQL(2) = "SELECT BNam, BRBIs, B2Bs, B3Bs, BHRs, BHits, BTmNam FROM Batting_Summary ORDER BY BHits DESC, BNam ASC"
-        SQL(3) = "SELECT BNam, BHits, B2Bs, B3Bs, BHRs, (BHits+(B2Bs*2)+(B3Bs*3)+(BHRs*4)) AS BTB, BTmNam FROM Batting_Summary ORDER BY (BHits+(B2Bs*2)+(B3Bs*3)+(BHRs*4)) DESC, BNam ASC"
+        SQL(3) = "SELECT BNam, BHits, B2Bs, B3Bs, BHRs, (BHits+B2Bs+(B3Bs*2)+(BHRs*3)) AS BTB, BTmNam FROM Batting_Summary ORDER BY (BHits+B2Bs+(B3Bs*2)+(BHRs*3)) DESC, BNam ASC"
         SQL(4) = "SELECT BNam, BHits, BRBIs, B3Bs, BHRs, B2Bs, BTmNam FROM Batting_Summary ORDER BY B2Bs DESC, BNam ASC"
         SQL(5) = "SELECT BNam, BHits, B2Bs, BRBIs, BHRs, B3Bs, BTmNam FROM Batting_Summary ORDER BY B3Bs DESC, BNam ASC"
         SQL(6) = "SELECT BNam, BHits, B2Bs, B3Bs, BRBIs, BHRs, BTmNam FROM Batting_Summary ORDER BY BHRs DESC, BNam ASC"
@@ -304,6 +306,8 @@ Partial Public Class CreateWebsiteForm
                 da.Fill(ds)
             Catch ex As Exception
                 MsgBox("Error filling dataset from file " & mdbDir & ssnFile & vbCrLf & vbCrLf & ex.Message, MsgBoxStyle.Critical, "DALTETEC Database")
+                ' A category whose query fails is left out.
+                Continue For
             End Try
 
             reccount = 0
@@ -319,10 +323,10 @@ Partial Public Class CreateWebsiteForm
 
             reccount = 0
             For i = 0 To ds.Tables(0).Rows.Count - 1
-                boolflag = Not (boolflag)
+                ' The cell text color follows the background of the row the cell is printed in:
+                ' its band (three categories) and rank, as the bands are shaded below.
+                boolflag = ((j \ 3) + i) Mod 2 = 0
                 If boolflag Then
-                    ' The cell text color is chosen here from this category's own alternation. The
-                    ' row background is chosen separately when the bands are printed.
                     sLineItems(j, i) = "<TD><FONT COLOR=""#" & _
                           txtcolor & """>" & ds.Tables(0).Rows(i)("BNam").ToString & "</FONT></TD><TD><FONT COLOR=""#" & _
                           txtcolor & """><A HREF=""" & ds.Tables(0).Rows(i)("BTmNam").ToString & "-Batting.html"">" & _
@@ -371,7 +375,7 @@ Partial Public Class CreateWebsiteForm
         Next
 
         PrintLine(k, "</TABLE>")
-        PrintLine(k, "</FONT><CENTER>")
+        PrintLine(k, "</FONT></CENTER>")
         PrintLine(k, "</BODY>")
         PrintLine(k, "</HTML>")
 

@@ -104,11 +104,13 @@ Partial Public Class CreateWebsiteForm
             MsgBox("Error filling dataset from file " & StatStructures.mdbDir & ssnFile & _
                    vbCrLf & vbCrLf & myException.Message, MsgBoxStyle.Critical, _
                    "DALTETEC Database")
+            ' Without the league list no page is written.
+            Exit Sub
         End Try
 
         lg = 0
 
-        For rowcnt = 1 To DTUS.Tables("Batting_Summary").Rows.Count - 1
+        For rowcnt = 0 To DTUS.Tables("Batting_Summary").Rows.Count - 1
             ' Leagues with an empty name, "Z" or a single space get no section.
             If DTUS.Tables("Batting_Summary").Rows(rowcnt).Item(0).ToString <> Nothing And _
                 DTUS.Tables("Batting_Summary").Rows(rowcnt).Item(0).ToString <> "Z" AndAlso _
@@ -157,7 +159,7 @@ Partial Public Class CreateWebsiteForm
             batsql_ary(0) = "SELECT BNam, BHits, B2Bs, B3Bs, BHRs, BABs, BTmNam, BLeague FROM Batting_Summary WHERE BLeague = ? ORDER BY BABs DESC, BNam ASC"
             batsql_ary(1) = "SELECT BNam, BHits, B2Bs, B3Bs, BHRs, BRuns, BTmNam, BLeague FROM Batting_Summary WHERE BLeague = ? ORDER BY BRuns DESC, BNam ASC"
             batsql_ary(2) = "SELECT BNam, BRBIs, B2Bs, B3Bs, BHRs, BHits, BTmNam, BLeague FROM Batting_Summary WHERE BLeague = ? ORDER BY BHits DESC, BNam ASC"
-            batsql_ary(3) = "SELECT BNam, BHits, B2Bs, B3Bs, BHRs, (BHits+(B2Bs*2)+(B3Bs*3)+(BHRs*4)) AS BTB, BTmNam, BLeague FROM Batting_Summary WHERE BLeague = ? ORDER BY (BHits+(B2Bs*2)+(B3Bs*3)+(BHRs*4)) DESC, BNam ASC"
+            batsql_ary(3) = "SELECT BNam, BHits, B2Bs, B3Bs, BHRs, (BHits+B2Bs+(B3Bs*2)+(BHRs*3)) AS BTB, BTmNam, BLeague FROM Batting_Summary WHERE BLeague = ? ORDER BY (BHits+B2Bs+(B3Bs*2)+(BHRs*3)) DESC, BNam ASC"
             batsql_ary(4) = "SELECT BNam, BHits, BRBIs, B3Bs, BHRs, B2Bs, BTmNam, BLeague FROM Batting_Summary WHERE BLeague = ? ORDER BY B2Bs DESC, BNam ASC"
             batsql_ary(5) = "SELECT BNam, BHits, B2Bs, BRBIs, BHRs, B3Bs, BTmNam, BLeague FROM Batting_Summary WHERE BLeague = ? ORDER BY B3Bs DESC, BNam ASC"
             batsql_ary(6) = "SELECT BNam, BHits, B2Bs, B3Bs, BRBIs, BHRs, BTmNam, BLeague FROM Batting_Summary WHERE BLeague = ? ORDER BY BHRs DESC, BNam ASC"
@@ -186,6 +188,8 @@ Partial Public Class CreateWebsiteForm
                     MsgBox("Error filling dataset from file " & StatStructures.mdbDir & ssnFile & _
                            vbCrLf & vbCrLf & myException.Message, MsgBoxStyle.Critical, _
                            "DALTETEC Database")
+                    ' A category whose query fails is left out.
+                    Continue For
                 End Try
 
                 colcnt = 0
@@ -251,7 +255,7 @@ Partial Public Class CreateWebsiteForm
 
         Next
 
-        PrintLine(filecnt, "</FONT><CENTER>")
+        PrintLine(filecnt, "</FONT></CENTER>")
         PrintLine(filecnt, "</BODY>")
         PrintLine(filecnt, "</HTML>")
 

@@ -79,14 +79,15 @@ Partial Public Class CreateWebsiteForm
             da.Fill(StatsDataSet)
         Catch ex As Exception
             MsgBox("Error filling dataset from file " & StatStructures.mdbDir & ssnFile & vbCrLf & vbCrLf & ex.Message, MsgBoxStyle.Critical, "DALTETEC Database")
-
+            ' Without the league list no page is written.
+            Exit Sub
         End Try
 
         ' Set the array to zero for starting position.
         DetailArraySpacing = 0
 
         ' See how Many Leagues this Session contains.
-        For loopValueC = 1 To StatsDataSet.Tables("Batting_Summary").Rows.Count - 1
+        For loopValueC = 0 To StatsDataSet.Tables("Batting_Summary").Rows.Count - 1
             ' Blank, "Z" and single-space league values do not get a section on the page.
             If StatsDataSet.Tables("Batting_Summary").Rows(loopValueC).Item(0).ToString = vbNullString Then
             ElseIf StatsDataSet.Tables("Batting_Summary").Rows(loopValueC).Item(0).ToString = "Z" Then
@@ -176,9 +177,9 @@ Partial Public Class CreateWebsiteForm
             DetailArrayOrderBy(0) = "SELECT BNam, BHits, B2Bs, B3Bs, BHRs, BABs, BTmNam, BLeague FROM Batting_Summary WHERE BLeague = ? ORDER BY BABs DESC, BNam ASC"
             DetailArrayOrderBy(1) = "SELECT BNam, BHits, B2Bs, B3Bs, BHRs, BRuns, BTmNam, BLeague FROM Batting_Summary WHERE BLeague = ? ORDER BY BRuns DESC, BNam ASC"
             DetailArrayOrderBy(2) = "SELECT BNam, BRBIs, B2Bs, B3Bs, BHRs, BHits, BTmNam, BLeague FROM Batting_Summary WHERE BLeague = ? ORDER BY BHits DESC, BNam ASC"
-            ' Total bases here are BHits plus twice B2Bs, three times B3Bs and four times BHRs.
-            ' For example 100, 20, 5 and 10 give 100 + 40 + 15 + 40 = 195.
-            DetailArrayOrderBy(3) = "SELECT BNam, BHits, B2Bs, B3Bs, BHRs, (BHits+(B2Bs*2)+(B3Bs*3)+(BHRs*4)) AS BTB, BTmNam, BLeague FROM Batting_Summary WHERE BLeague = ? ORDER BY (BHits+(B2Bs*2)+(B3Bs*3)+(BHRs*4)) DESC, BNam ASC"
+            ' Total bases here are BHits plus B2Bs, twice B3Bs and three times BHRs, as BHits
+            ' counts every hit once. For example 100, 20, 5 and 10 give 100 + 20 + 10 + 30 = 160.
+            DetailArrayOrderBy(3) = "SELECT BNam, BHits, B2Bs, B3Bs, BHRs, (BHits+B2Bs+(B3Bs*2)+(BHRs*3)) AS BTB, BTmNam, BLeague FROM Batting_Summary WHERE BLeague = ? ORDER BY (BHits+B2Bs+(B3Bs*2)+(BHRs*3)) DESC, BNam ASC"
             DetailArrayOrderBy(4) = "SELECT BNam, BHits, BRBIs, B3Bs, BHRs, B2Bs, BTmNam, BLeague FROM Batting_Summary WHERE BLeague = ? ORDER BY B2Bs DESC, BNam ASC"
             DetailArrayOrderBy(5) = "SELECT BNam, BHits, B2Bs, BRBIs, BHRs, B3Bs, BTmNam, BLeague FROM Batting_Summary WHERE BLeague = ? ORDER BY B3Bs DESC, BNam ASC"
             DetailArrayOrderBy(6) = "SELECT BNam, BHits, B2Bs, B3Bs, BRBIs, BHRs, BTmNam, BLeague FROM Batting_Summary WHERE BLeague = ? ORDER BY BHRs DESC, BNam ASC"
@@ -212,7 +213,8 @@ Partial Public Class CreateWebsiteForm
                     da.Fill(StatsDataSet)
                 Catch ex As Exception
                     MsgBox("Error filling dataset from file " & StatStructures.mdbDir & ssnFile & vbCrLf & vbCrLf & ex.Message, MsgBoxStyle.Critical, "DALTETEC Database")
-
+                    ' A category whose query fails is left out.
+                    Continue For
                 End Try
 
                 LineCounter = 0
@@ -237,10 +239,10 @@ Partial Public Class CreateWebsiteForm
 
                 ' We must do this for every league.
                 For loopValueRR = 0 To StatsDataSet.Tables(0).Rows.Count - 1
-                    ' The text colour picked here is stored inside the cell string. The row's
-                    ' background colour is picked separately when the table rows are written
-                    ' below.
-                    databool = Not databool ' flip the data bool setting to the opposite state True or False
+                    ' The text colour picked here is stored inside the cell string. It follows
+                    ' the background of the row the cell is written in below: its band (three
+                    ' categories) and rank.
+                    databool = ((loopValueR \ 3) + loopValueRR) Mod 2 = 0
 
                     'Put in some code to test if databool Not equals False
                     '   and format one color setting
@@ -305,7 +307,7 @@ Partial Public Class CreateWebsiteForm
         Next
 
 
-        PrintLine(FileNumber, "</FONT><CENTER>")
+        PrintLine(FileNumber, "</FONT></CENTER>")
         PrintLine(FileNumber, "</BODY>")
         PrintLine(FileNumber, "</HTML>")
         FileClose(FileNumber)
@@ -429,7 +431,8 @@ Partial Public Class CreateWebsiteForm
                 da.Fill(StatsDataSet)
             Catch ex As Exception
                 MsgBox("Error filling dataset from file " & StatStructures.mdbDir & ssnFile & vbCrLf & vbCrLf & ex.Message, MsgBoxStyle.Critical, "DALTETEC Database")
-
+                ' A category whose query fails is left out.
+                Continue For
             End Try
 
             ' These branches follow query indexes 0, 2 and 7, the computed values. The other
@@ -492,7 +495,7 @@ Partial Public Class CreateWebsiteForm
             StatsDataSet.Dispose()  ' Clean when finished
         Next
         PrintLine(FileNumber, "</TABLE>")
-        PrintLine(FileNumber, "</FONT><CENTER>")
+        PrintLine(FileNumber, "</FONT></CENTER>")
         PrintLine(FileNumber, "</BODY>")
         PrintLine(FileNumber, "</HTML>")
 

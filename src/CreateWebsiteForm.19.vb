@@ -154,6 +154,8 @@ Partial Public Class CreateWebsiteForm
                 ClubData.Fill(ClubSet)
             Catch sysExcept As System.Exception
                 MsgBox("Error filling dataset from file " & mdbDir & ssnFile & vbNewLine & vbNewLine & sysExcept.Message, MsgBoxStyle.Critical, "DALTETEC Database")
+                ' A category whose query fails is left out.
+                Continue For
             End Try
             'For Innings, change innings figure back to proper standards for processing
             If Counter1 = 0 Then
@@ -195,10 +197,10 @@ Partial Public Class CreateWebsiteForm
 
             RecNum = 0
             For Counter2 = 0 To ClubSet.Tables(0).Rows.Count - 1
-                ' The text colour is fixed here, when the cell text is built. The row background
-                ' is chosen later by a separate alternation in the print loop. The two flags are
-                ' independent of each other.
-                DataLineAlt = Not DataLineAlt
+                ' The text colour is fixed here, when the cell text is built, to match the
+                ' background of the row the cell is printed in: its pass (three categories) and
+                ' rank, as the print loop shades them.
+                DataLineAlt = ((Counter1 \ 3) + Counter2) Mod 2 = 0
                 If DataLineAlt = True Then
                     ' The team name links to that team's pitching page, named
                     ' "<team>-Pitching.html" in the same folder.
@@ -235,7 +237,7 @@ Partial Public Class CreateWebsiteForm
             rowCtr = rowCtr + 3
         Next Counter2
         PrintLine(FileNum2, "</TABLE>")
-        PrintLine(FileNum2, "</FONT><CENTER>")
+        PrintLine(FileNum2, "</FONT></CENTER>")
         PrintLine(FileNum2, "</BODY>")
         PrintLine(FileNum2, "</HTML>")
 
@@ -312,11 +314,13 @@ Partial Public Class CreateWebsiteForm
             ClubData.Fill(ClubSet)
         Catch sysExcept As System.Exception
             MsgBox("Error filling dataset from file " & mdbDir & ssnFile & vbNewLine & vbNewLine & sysExcept.Message, MsgBoxStyle.Critical, "DALTETEC Database")
+            ' Without the league list no page is written.
+            Exit Sub
         End Try
 
         'fill leagues array with league values
         NumOfLeagues = 0
-        For Counter1 = 1 To ClubSet.Tables("Pitching_Summary").Rows.Count - 1
+        For Counter1 = 0 To ClubSet.Tables("Pitching_Summary").Rows.Count - 1
             ' Comparing a string to Nothing tests for an empty string. This rejects empty and
             ' DBNull league values as well as "Z" and a single space.
             If ClubSet.Tables("Pitching_Summary").Rows(Counter1).Item(0).ToString <> Nothing And ClubSet.Tables("Pitching_Summary").Rows(Counter1).Item(0).ToString <> "Z" AndAlso ClubSet.Tables("Pitching_Summary").Rows(Counter1).Item(0).ToString <> " " Then
@@ -387,6 +391,8 @@ Partial Public Class CreateWebsiteForm
                     ClubData.Fill(ClubSet)
                 Catch sysExcept As System.Exception
                     MsgBox("Error filling dataset from file " & mdbDir & ssnFile & vbNewLine & vbNewLine & sysExcept.Message, MsgBoxStyle.Critical, "DALTETEC Database")
+                    ' A category whose query fails is left out.
+                    Continue For
                 End Try
                 'For Innings, change innings figure back to proper standards for processing
                 If Counter2 = 0 Then
@@ -444,7 +450,7 @@ Partial Public Class CreateWebsiteForm
             PrintLine(FileNum2, "<BR><BR>")
         Next Counter1
 
-        PrintLine(FileNum2, "</FONT><CENTER>")
+        PrintLine(FileNum2, "</FONT></CENTER>")
         PrintLine(FileNum2, "</BODY>")
         PrintLine(FileNum2, "</HTML>")
 

@@ -103,15 +103,14 @@ Partial Public Class CreateWebsiteForm
         Try
             Data_Adapter1.Fill(Data_Set)
         Catch ExcA As Exception
-            ' The error is shown in a message box and execution carries on to the table read
-            ' below.
+            ' The error is shown in a message box, and without the league list no page is
+            ' written.
             MsgBox("Error filling dataset from file " & mdbDir & ssnFile & vbNewLine & vbNewLine & ExcA.Message, MsgBoxStyle.Critical, "DALTETEC Database")
+            Exit Sub
         End Try
         With Data_Set.Tables("Pitching_Summary")
             lLgTotal = 0
-            ' The loop starts at row 1, so the first value the DISTINCT query returns is never
-            ' added to the league list.
-            For liRowCount = 1 To .Rows.Count - 1
+            For liRowCount = 0 To .Rows.Count - 1
                 ' In Visual Basic, comparing a string to Nothing is true for an empty string.
                 ' DBNull.ToString gives an empty string, so null and empty leagues are both
                 ' skipped here, along with "Z" and a single space.
@@ -159,6 +158,9 @@ Partial Public Class CreateWebsiteForm
         ' Each league gets its own heading and table in the same file, in the order its name was
         ' added to lLgArray.
         For lLgCt = 0 To lLgTotal - 1
+            ' Every league starts from empty cells, so a short list shows none of the league
+            ' before it.
+            ReDim lResultsArray(8, 24)
 
             '*************************************************************************************
             'This builds the SQL statement for the Variable part of the query.
@@ -199,6 +201,8 @@ Partial Public Class CreateWebsiteForm
                     Data_Adapter1.Fill(Data_Set)
                 Catch ExcB As Exception
                     MsgBox("Error filling dataset from file " & mdbDir & ssnFile & vbNewLine & vbNewLine & ExcB.Message, MsgBoxStyle.Critical, "DALTETEC Database")
+                    ' A category whose query fails is left out.
+                    Continue For
                 End Try
 
                 If i = 0 Then
@@ -256,10 +260,10 @@ Partial Public Class CreateWebsiteForm
 
                 With Data_Set.Tables(0)
                     For liRowCount = 0 To .Rows.Count - 1
-                        ' The flag is flipped before it is tested, so the first row after a reset
-                        ' uses the alternate colors. This flag sets only the cell text color. The
-                        ' row background is chosen separately when the bands are printed.
-                        lAlternateRow = Not lAlternateRow
+                        ' This flag sets only the cell text color, to match the background of
+                        ' the row the cell is printed in: its band (three stats) and rank, as the
+                        ' bands are shaded below.
+                        lAlternateRow = ((i \ 3) + liRowCount) Mod 2 = 0
                         If lAlternateRow = True Then
                             ' Each result cell is three TDs: name, linked team and the stat
                             ' aligned right. The link points to a file named from PTmNam plus
@@ -310,7 +314,7 @@ Partial Public Class CreateWebsiteForm
             PrintLine(lCurrentFile, "</TABLE>")
             PrintLine(lCurrentFile, "<BR><BR>")
         Next lLgCt
-        PrintLine(lCurrentFile, "</FONT><CENTER>")
+        PrintLine(lCurrentFile, "</FONT></CENTER>")
         PrintLine(lCurrentFile, "</BODY>")
         PrintLine(lCurrentFile, "</HTML>")
         FileClose(lCurrentFile)

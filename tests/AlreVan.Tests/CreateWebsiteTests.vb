@@ -28,6 +28,31 @@ Public Class CreateWebsiteTests
         Next
         Assert.Contains(" Bears 1 1 .500 .5 (1-1) (0-0) 7 7 ", PageText("index.html"))
         Assert.Contains(" Bo Baker R 3 100 18 30 49 5 1 4 18 ", PageText("Tigers      -Batting.html"))
+        ' SH holds the bunts alone; runs created take caught stealing and double plays off.
+        Assert.Contains(" Gus Gray R 3 70 11 21 34 2 1 3 11 3 1 0 7 10 2 1 2 0 ", PageText("Bears       -Batting.html"))
+        Assert.Contains(" 5.795 ", PageText("Bears       -Batting.html"))
+        ' The team's innings count the thirds: 20 1/3 and 5 2/3 make 26.
+        Assert.Contains(" Tigers 2 1 0 0 3.12 5 3 0 0 26 ", PageText("TeamPitchingReport.html"))
+        ' A total base for each base; every league gets leaders of its own.
+        Assert.Contains(" Bo Baker Tigers 49 ", PageText("BattingLeaders.html"))
+        Assert.Contains("Batting Leaders For League A", PageText("LeagueBattingLeaders.html"))
+        Dim pitchingLeaders As String() = PageText("LeaguePitchingLeaders.html").Split({"Pitching Leaders For League B"}, StringSplitOptions.None)
+        Assert.Contains("Pitching Leaders For League A", pitchingLeaders(0))
+        Assert.Contains("Oz Orr", pitchingLeaders(1))
+        Assert.DoesNotContain("Kid Kane", pitchingLeaders(1))
+    End Sub
+
+    <Fact>
+    Public Sub GenerateGoesOnWhenTheLeadersCannotReadTheSeason()
+        Dim form As CreateWebsiteForm = OpenOnSeason(Of CreateWebsiteForm)()
+        File.Delete(mdbDir & "1999.mdb")
+        Dim messages As List(Of String) = AnswerMessageBoxes()
+        form.GenerateButton.PerformClick()
+        Assert.Equal("Done!", form.ProgressLabel.Text)
+        Assert.NotEmpty(messages)
+        Assert.All(messages, Sub(m) Assert.StartsWith("Error filling dataset from file " & mdbDir & "1999.mdb", m))
+        Assert.True(File.Exists(webDir & "index.html"))
+        form.Close()
     End Sub
 
     <Fact>

@@ -10,7 +10,8 @@ Module SeasonFiles
         New Object() {"Lions", "W", 2, "Bears", "E", 4},
         New Object() {"Hawks", "W", 1, "Wolves", "E", 6}}
 
-    ' Team, name, at-bats, hits, doubles, triples, home runs, walks, strike-outs, RBIs, steals.
+    ' Team, name, at-bats, hits, doubles, triples, home runs, walks, strike-outs, RBIs, steals and,
+    ' for Gus Gray alone, caught stealing, double plays, sacrifice bunts and flies.
     ReadOnly Batters As Object()() = {
         New Object() {"Tigers", "Bo Baker", 100, 30, 5, 1, 4, 10, 20, 18, 3},
         New Object() {"Tigers", "Ed Evans", 90, 25, 4, 0, 2, 8, 15, 12, 1},
@@ -21,19 +22,21 @@ Module SeasonFiles
         New Object() {"Tigers", "Bud Bell", 3, 1, 0, 0, 0, 0, 1, 0, 0},
         New Object() {"Tigers", "Cal Cobb", 2, 0, 0, 0, 0, 0, 1, 0, 0},
         New Object() {"Tigers", "Dee Dent", 1, 0, 0, 0, 0, 0, 1, 0, 0},
-        New Object() {"Bears", "Gus Gray", 70, 21, 2, 1, 3, 7, 10, 11, 2},
+        New Object() {"Bears", "Gus Gray", 70, 21, 2, 1, 3, 7, 10, 11, 2, 1, 2, 3, 1},
         New Object() {"Lions", "Hal Hill", 60, 15, 3, 0, 1, 5, 9, 6, 1},
         New Object() {"Hawks", "Ike Ives", 50, 12, 1, 1, 0, 4, 8, 5, 0},
         New Object() {"Wolves", "Jo Jones", 40, 9, 2, 0, 1, 3, 7, 4, 1}}
 
     ' Team, name, games, starts, innings, thirds, earned runs, hits, walks, strike-outs, wins, losses.
+    ' The Rams' pitcher, with no games on the schedule, is the one in league "B".
     ReadOnly Pitchers As Object()() = {
         New Object() {"Tigers", "Ace Adams", 3, 3, 20, 1, 6, 18, 5, 22, 2, 1},
         New Object() {"Tigers", "Fu Frost", 2, 0, 5, 2, 3, 6, 2, 4, 0, 0},
         New Object() {"Bears", "Kid Kane", 3, 3, 18, 0, 8, 20, 6, 15, 1, 1},
         New Object() {"Lions", "Lou Lee", 2, 2, 9, 0, 4, 10, 3, 7, 0, 1},
         New Object() {"Hawks", "Max Moss", 1, 1, 8, 0, 6, 9, 2, 5, 0, 1},
-        New Object() {"Wolves", "Ned Nash", 1, 1, 9, 0, 1, 4, 1, 8, 1, 0}}
+        New Object() {"Wolves", "Ned Nash", 1, 1, 9, 0, 1, 4, 1, 8, 1, 0},
+        New Object() {"Rams", "Oz Orr", 1, 1, 7, 0, 2, 5, 1, 6, 0, 0}}
 
     ' Team, name, position index (0 pitcher ... 9 designated hitter), games, put-outs, assists, errors.
     ReadOnly Fielders As Object()() = {
@@ -65,12 +68,15 @@ Module SeasonFiles
         For Each b In Batters
             Dim bat As New BatSummary With {.BLeague = "A", .BTmNam = b(0), .BNam = b(1), .BBats = "R", .BGames = 3, .BABs = b(2),
                 .BHits = b(3), .B2Bs = b(4), .B3Bs = b(5), .BHRs = b(6), .BBBs = b(7), .BKs = b(8), .BRBIs = b(9), .BSBs = b(10), .BRuns = b(9)}
+            If b.Length > 11 Then
+                bat.BCSs = b(11) : bat.BGDP = b(12) : bat.BSacB = b(13) : bat.BSacF = b(14)
+            End If
             FilePut(f, bat)
         Next
         FileClose(f)
         FileOpen(f, folder & "SEASON.STP", OpenMode.Random, OpenAccess.Write, OpenShare.Default, 76)
         For Each p In Pitchers
-            Dim pit As New PitSummary With {.PLeague = "A", .PTmNam = p(0), .PNam = p(1), .PThrows = "L", .PGames = p(2), .PStarts = p(3),
+            Dim pit As New PitSummary With {.PLeague = If(p(0) = "Rams", "B", "A"), .PTmNam = p(0), .PNam = p(1), .PThrows = "L", .PGames = p(2), .PStarts = p(3),
                 .PInns = p(4), .P3rds = p(5), .PERuns = p(6), .PRuns = p(6), .PHits = p(7), .PBBs = p(8), .PSOs = p(9), .PWin = p(10), .PLoss = p(11), .PBF = p(4) * 4}
             FilePut(f, pit)
         Next
