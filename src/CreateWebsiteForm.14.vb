@@ -19,6 +19,8 @@ Partial Public Class CreateWebsiteForm
         Dim ct1, ct2 As Integer
         Dim opTeamexists As Boolean
         Dim ip, ipf As Double
+        ' The true innings that the rates divide by, thirds as fractions.
+        Dim innings As Double
         Dim tleague, name2, tname, num As String
         Dim paab, pg, pgs, pcg, pshut, pinn, p3rd As Double
         Dim pr, per, ph, p2bs, p3bs, phr As Double
@@ -276,12 +278,13 @@ Partial Public Class CreateWebsiteForm
                     ' ERA 90 / 44.667 = 2.01, SO/9 40 / 44.667 * 9 = 8.1, Opp BA 50 / 225 = .222,
                     ' WHIP 70 / 44.667 = 1.57. Double division does not throw, so no innings
                     ' give a non-finite value that Format writes as text.
-                    eraavg = Format((per * 9) / (pinn + p3rd / 3), "##0.00")
-                    so9avg = Format((pso / (pinn + p3rd / 3) * 9), "###.0")
+                    innings = pinn + p3rd / 3
+                    eraavg = Format((per * 9) / innings, "##0.00")
+                    so9avg = Format((pso / innings * 9), "###.0")
                     ' The denominator is batters faced minus walks and hit batters. "#.000"
                     ' prints no leading zero, so .222 rather than 0.222.
                     teambattingavgop = Format((ph / (pbf - pbb - phb)), "#.000")
-                    teamwhip = Format((ph + pbb) / (pinn + p3rd / 3), "##0.00")
+                    teamwhip = Format((ph + pbb) / innings, "##0.00")
                     If pitchinga Then
                         ' Double values are concatenated with the current culture's
                         ' formatting, so under a comma-decimal culture ip shows as 44,7.
@@ -333,12 +336,13 @@ Partial Public Class CreateWebsiteForm
 
             ' Team rates divide by the summed innings and thirds, and the IP column prints
             ' ip. A team with no innings gets non-finite rates rather than an exception.
-            eraavg = Format((zer(nCtr) * 9) / (zinn(nCtr) + z3rd(nCtr) / 3), "##0.00")
-            so9avg = Format((zso(nCtr) / (zinn(nCtr) + z3rd(nCtr) / 3) * 9), "###.0")
+            innings = zinn(nCtr) + z3rd(nCtr) / 3
+            eraavg = Format((zer(nCtr) * 9) / innings, "##0.00")
+            so9avg = Format((zso(nCtr) / innings * 9), "###.0")
             ' This is the same Opp BA rule as for each pitcher, applied to team sums. If
             ' batters faced equals walks plus hit batters, the value is non-finite.
             teambattingavgop = Format((zh(nCtr) / (zbf(nCtr) - zbb(nCtr) - zhb(nCtr))), "#.000")
-            teamwhip = Format((zh(nCtr) + zbb(nCtr)) / (zinn(nCtr) + z3rd(nCtr) / 3), "##0.00")
+            teamwhip = Format((zh(nCtr) + zbb(nCtr)) / innings, "##0.00")
             If pitchinga Then
                 ' Each team name links to the page named after the team with ".html" in the
                 ' same folder.
