@@ -12,10 +12,16 @@ Module TestSupport
         target.GetType().GetField(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(target, value)
     End Sub
 
-    ''' <summary>Closes each message box as it opens while the test runs; returns the texts shown.</summary>
+    Private closer As Timer
+
+    ''' <summary>
+    ''' Closes each message box as it opens from now on; returns the texts shown. A later call
+    ''' stops the earlier closer, so each test gets its own messages.
+    ''' </summary>
     Function AnswerMessageBoxes() As List(Of String)
         Dim shown As New List(Of String)
-        Dim closer As New Timer With {.Interval = 100}
+        If closer IsNot Nothing Then closer.Dispose()
+        closer = New Timer With {.Interval = 100}
         AddHandler closer.Tick, Sub()
                                     For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Name = "MessageBoxForm").ToList()
                                         shown.Add(box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box))
