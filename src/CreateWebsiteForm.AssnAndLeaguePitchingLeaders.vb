@@ -15,7 +15,6 @@ Partial Public Class CreateWebsiteForm
         System.Windows.Forms.Application.DoEvents()
 
         Dim FileNum2 As Integer
-        Dim SQL As String
         Dim ClubData As OleDbDataAdapter
         Dim ClubSet As DataSet
         Dim ConnStr As String
@@ -25,28 +24,15 @@ Partial Public Class CreateWebsiteForm
         Dim Counter2 As Integer
         Dim NumOfPlayers As Integer
 
-        Dim TeamName As String
-        Dim NewTeamName As String
-        Dim LastAvg As Double
         Dim RecNum As Integer
         Dim rowCtr As Integer
         Dim colCtr As Integer
-        Dim TeamCnt As Integer
-        Dim Wins As Integer
-        Dim Losses As Integer
-        Dim GBack As String
         Dim NumOfLines As Integer
         ' The array holds 9 categories of 25 rows. Index 8 is never filled from the database. It
         ' stays empty so the third block of three columns has a blank partner for categories 6 and
         ' 7.
         Dim DataArray(8, 24) As String
-        Dim HrefLink As String
-        Dim SQLAddition As String
-        Dim TempLeague As String
         Dim DataLineAlt As Boolean
-        Dim TotalAB As Integer
-        Dim TotalARuns As Integer
-        Dim th As Integer
 
         Dim PageBkColor As String
         Dim PageTextColor As String
@@ -249,7 +235,6 @@ Partial Public Class CreateWebsiteForm
         System.Windows.Forms.Application.DoEvents()
 
         Dim FileNum2 As Integer
-        Dim SQL As String
         Dim ClubData As OleDbDataAdapter
         Dim ClubSet As DataSet
         Dim ConnStr As String
@@ -259,11 +244,7 @@ Partial Public Class CreateWebsiteForm
         Dim Counter2 As Integer
         Dim Counter3 As Integer
         Dim NumOfLeagues As Integer
-        Dim TeamName As String
-        Dim NewTeamName As String
-        Dim LastAvg As Double
         Dim RecNum As Integer
-        Dim Ctr As Integer
         Dim Leagues() As String
         Dim NumOfLines As Integer
         Dim NumOfPlayers As Integer
@@ -279,7 +260,6 @@ Partial Public Class CreateWebsiteForm
         Dim DataLineBkColorB As String
         Dim DataLineTextColorB As String
         Dim LinkColor As String
-        Dim th As Integer
 
         PageBkColor = GetColorAsText(PitchingLeadersReportPageBackColor)
         PageTextColor = GetColorAsText(PitchingLeadersReportPageTextColor)

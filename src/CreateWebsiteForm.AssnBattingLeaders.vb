@@ -4,7 +4,6 @@ Imports System.IO
 Imports Microsoft.VisualBasic
 Imports System.Data
 Imports Microsoft.Win32
-Imports AlreVan.ErrorHandler
 Imports AlreVan.StatStructures
 Imports System.Data.OleDb
 

@@ -64,7 +64,6 @@ Partial Public Class CreateWebsiteForm
 
         Dim lg_ary() As String
 
-        Dim batheadings_cnt As Integer
         Dim batheadings_ary() As String
         Dim batsql_cnt As Integer
         Dim batsql_ary() As String

@@ -36,7 +36,6 @@ Partial Public Class CreateWebsiteForm
         Dim i As Integer
         Dim lCurrentFile As Integer
         Dim lListLimit As Integer
-        Dim lDecPts As String
         Dim lPageBackColor As String
         Dim lPageTextColor As String
         Dim lTitleBackColor As String
