@@ -93,25 +93,25 @@ Partial Public Class CreateDATForm
     End Sub
 
     Private Sub SelectLeagueButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SelectLeagueButton.Click
-        Dim bb As Boolean
+        Dim listed As Boolean
         Dim oo As Integer
         Dim pp As Integer
 
         Me.Cursor = Cursors.WaitCursor
-        bb = False
+        listed = False
         DivisionBox.Items.Clear()
         TeamBox.Items.Clear()
         For oo = 0 To ds.Tables("Stat_Summary").Rows.Count - 1
-            bb = False
+            listed = False
             For pp = 0 To DivisionBox.Items.Count - 1
                 ' Division names are de-duplicated by scanning those already added, so each name
                 ' appears once. Only the visitor league and division columns are read.
                 If ds.Tables("Stat_Summary").Rows(oo)("Vdiv").ToString() = DivisionBox.GetItemText(DivisionBox.Items.Item(pp)) Then
-                    bb = True
+                    listed = True
                     Exit For
                 End If
             Next
-            If bb = False Then
+            If listed = False Then
                 If ds.Tables("Stat_Summary").Rows(oo)("Vleague").ToString() = LeagueBox.Text Then
                     DivisionBox.Items.Add(ds.Tables("Stat_Summary").Rows(oo)("Vdiv").ToString())
                 End If
@@ -121,24 +121,24 @@ Partial Public Class CreateDATForm
     End Sub
 
     Private Sub SelectDivisionButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SelectDivisionButton.Click
-        Dim bb As Boolean
+        Dim listed As Boolean
         Dim oo As Integer
         Dim pp As Integer
 
         Me.Cursor = Cursors.WaitCursor
-        bb = False
+        listed = False
         TeamBox.Items.Clear()
         For oo = 0 To ds.Tables("Stat_Summary").Rows.Count - 1
-            bb = False
+            listed = False
             For pp = 0 To TeamBox.Items.Count - 1
                 ' Team names are de-duplicated the same way. Teams are taken only from the visitor
                 ' columns, matching both the league and the division.
                 If ds.Tables("Stat_Summary").Rows(oo)("Vnam").ToString() = TeamBox.GetItemText(TeamBox.Items.Item(pp)) Then
-                    bb = True
+                    listed = True
                     Exit For
                 End If
             Next
-            If bb = False Then
+            If listed = False Then
                 If ds.Tables("Stat_Summary").Rows(oo)("Vleague").ToString() = LeagueBox.Text And ds.Tables("Stat_Summary").Rows(oo)("Vdiv").ToString() = DivisionBox.Text Then
                     TeamBox.Items.Add(ds.Tables("Stat_Summary").Rows(oo)("Vnam").ToString())
                 End If
@@ -148,7 +148,6 @@ Partial Public Class CreateDATForm
     End Sub
 
     Private Sub SelectTeamButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SelectTeamButton.Click
-        Dim bb As Boolean
         Dim pp As Integer
         Dim qq As Integer
         Dim rr As Integer
@@ -164,7 +163,6 @@ Partial Public Class CreateDATForm
         Dim StreakLosses As Integer
 
         Me.Cursor = Cursors.WaitCursor
-        bb = False
         DataListView.Items.Clear()
         DataListView.Columns.Clear()
 
@@ -330,18 +328,17 @@ Partial Public Class CreateDATForm
     End Sub
 
     Private Sub ButtonStart_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonStart.Click
-        Dim datfilename As Integer
+        Dim datFile As Integer
         Dim oo As Integer
         Dim lg As String
         Dim dv As String
         Dim dp As String
         Dim pe As String
-        Dim ot As String
+        Dim colorOption As String
         Dim ys As String
-        Dim pv As String
+        Dim optionsLine As String
         Dim nt As String
-        Dim hd As Boolean
-        Dim te As String
+        Dim hasOptions As Boolean
         Dim ph As String
 
         ' With no file name, nothing is opened or written.
@@ -351,22 +348,21 @@ Partial Public Class CreateDATForm
 
         ' FreeFile supplies an unused file number for the FileOpen, PrintLine and FileClose calls
         ' that follow.
-        datfilename = FreeFile()
-        te = Application.ExecutablePath.Substring(0, Application.ExecutablePath.Length - Path.GetFileName(Application.ExecutablePath()).Length)
+        datFile = FreeFile()
 
         ' Output mode creates the file, or empties an existing file of the same name before
         ' writing.
-        FileOpen(datfilename, datDir & DATNameBox.Text & ".dat", OpenMode.Output, OpenAccess.Write, OpenShare.Default)
+        FileOpen(datFile, datDir & DATNameBox.Text & ".dat", OpenMode.Output, OpenAccess.Write, OpenShare.Default)
 
         lg = ""
         dv = ""
         dp = ""
         pe = ""
-        ot = ""
+        colorOption = ""
         ys = ""
         nt = ""
-        hd = False
-        pv = ""
+        hasOptions = False
+        optionsLine = ""
 
         If TeamLeagueBox.Text = "" Then
             ' A single space keeps the league field from collapsing, so the header keeps its
@@ -401,9 +397,9 @@ Partial Public Class CreateDATForm
         End If
 
         If ColorComboBox.Text = "" Or ColorComboBox.Text = "Default" Then
-            ot = ""
+            colorOption = ""
         Else
-            ot = "COL=" & ColorComboBox.Text
+            colorOption = "COL=" & ColorComboBox.Text
         End If
         If YearBox.Text = "" Then
             ys = "    "
@@ -421,74 +417,74 @@ Partial Public Class CreateDATForm
         ' The team header line is "*", the league, seven spaces, the division, the 4-wide year, a
         ' space, the 12-wide display name and the fixed column titles. The fixed widths keep the
         ' titles at the same column whatever the team.
-        PrintLine(datfilename, "*" & lg & "       " & dv & ys & " " & dp & " AB Hit  2B  3B  HR  BB  SO RBI B DEF SB CS Gam Gam-P Gam-P Gam-P Gam-P")
+        PrintLine(datFile, "*" & lg & "       " & dv & ys & " " & dp & " AB Hit  2B  3B  HR  BB  SO RBI B DEF SB CS Gam Gam-P Gam-P Gam-P Gam-P")
         ' Item 0 of each list is the header row added when a team is selected. The loop starts at
         ' 1 so that header is not written again under the fixed header printed just above.
         For oo = 1 To StartersList.Items.Count - 1
-            PrintLine(datfilename, StartersList.Items.Item(oo).Text)
+            PrintLine(datFile, StartersList.Items.Item(oo).Text)
         Next
         ' This is a text comparison with the label, so only the exact text "8" adds this fixed
         ' line.
         If StarterMaxLabel.Text = "8" Then
-            PrintLine(datfilename, "09    01")
+            PrintLine(datFile, "09    01")
         End If
-        PrintLine(datfilename, "*Pitchers                  Inn Hit  2B  3B  HR  BB  SO ERA T   W  L  S Gam  St     AB   H HR  BB  SO")
+        PrintLine(datFile, "*Pitchers                  Inn Hit  2B  3B  HR  BB  SO ERA T   W  L  S Gam  St     AB   H HR  BB  SO")
         For oo = 1 To PitchersList.Items.Count - 1
-            PrintLine(datfilename, PitchersList.Items.Item(oo).Text)
+            PrintLine(datFile, PitchersList.Items.Item(oo).Text)
         Next
-        PrintLine(datfilename, "*Bench                      AB Hit  2B  3B  HR  BB  SO RBI B DEF SB CS Gam Gam-P Gam-P Gam-P Gam-P")
+        PrintLine(datFile, "*Bench                      AB Hit  2B  3B  HR  BB  SO RBI B DEF SB CS Gam Gam-P Gam-P Gam-P Gam-P")
         For oo = 1 To BenchList.Items.Count - 1
-            PrintLine(datfilename, BenchList.Items.Item(oo).Text)
+            PrintLine(datFile, BenchList.Items.Item(oo).Text)
         Next
         ' Builds one options line in a fixed order: park effect, picture, then colour, joined by
         ' commas. For example, "PE=105,COL=Red". The line is written only when at least one option
         ' is present.
         If pe <> "" Then
-            hd = True
-            pv = pe
+            hasOptions = True
+            optionsLine = pe
         End If
         If ph <> "" Then
-            hd = True
-            If pv <> "" Then
-                pv = pv & "," & ph
+            hasOptions = True
+            If optionsLine <> "" Then
+                optionsLine = optionsLine & "," & ph
             Else
-                pv = ph
+                optionsLine = ph
             End If
         End If
         ' An empty colour becomes "Default", so the test below treats a blank box and "Default"
         ' alike and writes no COL entry.
-        If ot = "" Then
-            ot = "Default"
+        If colorOption = "" Then
+            colorOption = "Default"
         End If
-        If ot <> "Default" Then
-            hd = True
-            If pv <> "" Then
-                pv = pv & "," & ot
+        If colorOption <> "Default" Then
+            hasOptions = True
+            If optionsLine <> "" Then
+                optionsLine = optionsLine & "," & colorOption
             Else
-                pv = ot
+                optionsLine = colorOption
             End If
         End If
-        If hd = True Then
-            PrintLine(datfilename, "*" & pv)
+        If hasOptions = True Then
+            PrintLine(datFile, "*" & optionsLine)
         End If
         ' The "###" separator is written only when something follows it, either reserve players or
         ' notes.
         If ReserveList.Items.Count > 1 Or nt <> "" Then
-            PrintLine(datfilename, "###")
+            PrintLine(datFile, "###")
         End If
         If ReserveList.Items.Count > 1 Then
             For oo = 1 To ReserveList.Items.Count - 1
                 ' As with the other lists, entry 0 is skipped. Substring(1) drops the first
                 ' character of each entry, so every entry must be at least one character long or
                 ' it throws.
-                PrintLine(datfilename, ReserveList.Items.Item(oo).Text.Substring(1))
+                PrintLine(datFile, ReserveList.Items.Item(oo).Text.Substring(1))
             Next
         End If
         If nt <> "" Then
-            PrintLine(datfilename, nt)
+            PrintLine(datFile, nt)
         End If
 
-        FileClose(datfilename)
+        FileClose(datFile)
     End Sub
 
     ''' <summary>
