@@ -25,9 +25,7 @@ Partial Public Class CreateDATForm
 		Dim totalAssistsByPos(9) As Double
 		Dim totalPutOutsByPos(9) As Double
 		Dim playerPosition As String
-		Dim playerGames As String
 
-		Dim playerDEFAB As String
 		Dim playerDEFRF As String
 
 		Dim newItem As ListViewItem
@@ -79,8 +77,6 @@ Partial Public Class CreateDATForm
 				' Each pitcher starts from zero, so one with no fielding or batting row gets none of
 				' the last one's figures.
 				playerDEFRF = ""
-				playerDEFAB = ""
-				playerGames = ""
 				totalGamesPlayedByPos(0) = 0
 				totalGamesPlayedByPos(1) = 0
 				totalGamesPlayedByPos(2) = 0
@@ -181,8 +177,6 @@ Partial Public Class CreateDATForm
 				End If
 
 				playerPosition = GetPlayerPosition(totalGamesPlayedByPos)
-				playerGames = GetPlayerGamPLine(totalGamesPlayedByPos)
-				playerDEFAB = GetPlayerDEFSlot(totalErrorsByPos, totalAssistsByPos, totalPutOutsByPos)
 
 				newItem.Text = DoPitcherLine(playerPosition, myDataSet.Tables("Pitching").Rows(i)("PNam").ToString, myDataSet.Tables("Pitching").Rows(i)("PThrows").ToString, _
 					myDataSet.Tables("Pitching").Rows(i)("PInns").ToString, myDataSet.Tables("Pitching").Rows(i)("PHits").ToString, myDataSet.Tables("Pitching").Rows(i)("P2Bs").ToString, _

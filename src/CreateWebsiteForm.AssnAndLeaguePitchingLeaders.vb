@@ -38,8 +38,6 @@ Partial Public Class CreateWebsiteForm
         Dim PageTextColor As String
         Dim TitleBkColor As String
         Dim TitleTextColor As String
-        Dim SubTitleBkColor As String
-        Dim SubTitleTextColor As String
         Dim DataLineBkColorA As String
         Dim DataLineTextColorA As String
         Dim DataLineBkColorB As String
@@ -50,8 +48,6 @@ Partial Public Class CreateWebsiteForm
         PageTextColor = GetColorAsText(PitchingLeadersReportPageTextColor)
         TitleBkColor = GetColorAsText(PitchingLeadersReportTitleBackColor)
         TitleTextColor = GetColorAsText(PitchingLeadersReportTitleTextColor)
-        SubTitleBkColor = GetColorAsText(PitchingLeadersReportLgDivBackColor)
-        SubTitleTextColor = GetColorAsText(PitchingLeadersReportLgDivTextColor)
         DataLineBkColorA = GetColorAsText(PitchingLeadersReportDataLineBackColor)
         DataLineTextColorA = GetColorAsText(PitchingLeadersReportDataLineTextColor)
         DataLineBkColorB = GetColorAsText(PitchingLeadersReportAltDataLineBackColor)
@@ -253,8 +249,6 @@ Partial Public Class CreateWebsiteForm
         Dim PageTextColor As String
         Dim TitleBkColor As String
         Dim TitleTextColor As String
-        Dim SubTitleBkColor As String
-        Dim SubTitleTextColor As String
         Dim DataLineBkColorA As String
         Dim DataLineTextColorA As String
         Dim DataLineBkColorB As String
@@ -265,8 +259,6 @@ Partial Public Class CreateWebsiteForm
         PageTextColor = GetColorAsText(PitchingLeadersReportPageTextColor)
         TitleBkColor = GetColorAsText(PitchingLeadersReportTitleBackColor)
         TitleTextColor = GetColorAsText(PitchingLeadersReportTitleTextColor)
-        SubTitleBkColor = GetColorAsText(PitchingLeadersReportLgDivBackColor)
-        SubTitleTextColor = GetColorAsText(PitchingLeadersReportLgDivTextColor)
         DataLineBkColorA = GetColorAsText(PitchingLeadersReportDataLineBackColor)
         DataLineTextColorA = GetColorAsText(PitchingLeadersReportDataLineTextColor)
         DataLineBkColorB = GetColorAsText(PitchingLeadersReportAltDataLineBackColor)

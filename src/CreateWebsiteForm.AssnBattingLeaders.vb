@@ -21,8 +21,6 @@ Partial Public Class CreateWebsiteForm
 
         Dim bgcolor As String
         Dim txtcolor As String
-        Dim qdcolor As String
-        Dim qtcolor As String
         Dim htcolor As String
         Dim hdcolor As String
         Dim http As String
@@ -31,8 +29,6 @@ Partial Public Class CreateWebsiteForm
         Dim PageTColor As String = GetColorAsText(BattingLeadersReportPageTextColor)
         Dim TitleBColor As String = GetColorAsText(BattingLeadersReportTitleBackColor)
         Dim TitleTColor As String = GetColorAsText(BattingLeadersReportTitleTextColor)
-        qdcolor = GetColorAsText(BattingLeadersReportLgDivBackColor)
-        qtcolor = GetColorAsText(BattingLeadersReportLgDivTextColor)
         hdcolor = GetColorAsText(BattingLeadersReportDataLineBackColor)
         htcolor = GetColorAsText(BattingLeadersReportDataLineTextColor)
         bgcolor = GetColorAsText(BattingLeadersReportAltDataLineBackColor)
@@ -193,8 +189,6 @@ Partial Public Class CreateWebsiteForm
 
         Dim bgcolor As String
         Dim txtcolor As String
-        Dim qdcolor As String
-        Dim qtcolor As String
         Dim htcolor As String
         Dim hdcolor As String
         Dim http As String
@@ -204,8 +198,6 @@ Partial Public Class CreateWebsiteForm
         Dim PageTColor As String = GetColorAsText(BattingLeadersReportPageTextColor)
         Dim TitleBColor As String = GetColorAsText(BattingLeadersReportTitleBackColor)
         Dim TitleTColor As String = GetColorAsText(BattingLeadersReportTitleTextColor)
-        qdcolor = GetColorAsText(BattingLeadersReportLgDivBackColor)
-        qtcolor = GetColorAsText(BattingLeadersReportLgDivTextColor)
         hdcolor = GetColorAsText(BattingLeadersReportDataLineBackColor)
         htcolor = GetColorAsText(BattingLeadersReportDataLineTextColor)
         bgcolor = GetColorAsText(BattingLeadersReportAltDataLineBackColor)

@@ -22,7 +22,7 @@ Partial Public Class CreateWebsiteForm
         Const CellSpacing As String = "0"
         Dim ABperHR As Double
         Dim HalfMatch As Boolean
-        Dim LeagueAB, L1B2Bs, L1B2BsL, L1B2BsR, LeagueHits, L1B3Bs, L1B3BsL, L1B3BsR, LeagueHRs, HRPct, Ave, L1BABs, L1BABsL, L1BABsR As Double
+        Dim L1B2Bs, L1B2BsL, L1B2BsR, L1B3Bs, L1B3BsL, L1B3BsR, HRPct, Ave, L1BABs, L1BABsL, L1BABsR As Double
         Dim TB2Bs(), TB2BsL(), TB2BsR(), TB3Bs(), TB3BsL(), TB3BsR(), TBABs(), TBABsL(), TBABsR() As Double
         Dim TBNam() As String
         Dim TBBBs(), TBBBsL(), TBBBsR(), TBCSs(), TBErrs(), TBGames(), TBGameCtr(), TBGDP(), TBBHP(), TBHits(), TBHitsL(), TBHitsR(), TBHRs(), TBHRsL(), TBHRsR(), TBKs(), TBKsL(), TBKsR() As Double
@@ -33,12 +33,11 @@ Partial Public Class CreateWebsiteForm
         Dim L1BBBs, L1BBBsL, L1BBBsR, L1BCSs, L1BErrs, L1BGameCtr, L1BGames, L1BGDP, L1BBHP, L1BHits, L1BHitsL, L1BHitsR, L1BHRs, L1BHRsL, L1BHRsR, L1BKs, L1BKsL, L1BKsR As Double
         Dim PlayerLeague, PlayerName, AltDataLineColor, AltDataLineTextColor As String
         Dim L1BRBIs As Double
-        Dim DataLineColor, DataLineTextColor, LeagueDivColor, LeagueDivTextColor, LinksColor, PageBackColor, PageTextColor, TitleColor, TitleTextColor As String
+        Dim DataLineColor, DataLineTextColor, LinksColor, PageBackColor, PageTextColor, TitleColor, TitleTextColor As String
         Dim L1BRuns, L1BSacB, L1BSacF, L1BSBs, L1BStreak As Double
-        Dim PlayerTeam As String
         Dim PageNum As Integer = 0
         Dim TeamGamesTmp As Boolean
-        Dim ISO, LeagueRuns As Double
+        Dim ISO As Double
         Dim TeamGamesLeague() As String
         Dim OBP, OPS, RC27, SBPct, SLG, TAve As Double
         Dim TeamGamesName(0) As String
@@ -53,8 +52,6 @@ Partial Public Class CreateWebsiteForm
         PageTextColor = GetColorAsText(BattingReportPageTextColor)
         TitleColor = GetColorAsText(BattingReportTitleBackColor)
         TitleTextColor = GetColorAsText(BattingReportTitleTextColor)
-        LeagueDivColor = GetColorAsText(BattingReportLgDivBackColor)
-        LeagueDivTextColor = GetColorAsText(BattingReportLgDivTextColor)
         DataLineColor = GetColorAsText(BattingReportDataLineBackColor)
         DataLineTextColor = GetColorAsText(BattingReportDataLineTextColor)
         AltDataLineColor = GetColorAsText(BattingReportAltDataLineBackColor)
@@ -62,11 +59,7 @@ Partial Public Class CreateWebsiteForm
         LinksColor = GetColorAsText(BattingReportLinkColor)
 
         SBPct = 0
-        LeagueAB = 0
-        LeagueHits = 0
-        LeagueHRs = 0
         HRPct = 0
-        LeagueRuns = 0
         Ave = 0
         OBP = 0
         SLG = 0
@@ -76,7 +69,6 @@ Partial Public Class CreateWebsiteForm
         RC27 = 0
         ABperHR = 0
         PlayerLeague = ""
-        PlayerTeam = ""
         PlayerName = ""
         PlayerBats = ""
         L1BGameCtr = 0
@@ -303,7 +295,6 @@ Partial Public Class CreateWebsiteForm
                     ' many rows were printed before it, across all pages in this run.
                     HalfMatch = Not (HalfMatch)
                     PlayerLeague = ds.Tables(bat).Rows(TCtr).Item("BLeague").ToString
-                    PlayerTeam = ds.Tables(bat).Rows(TCtr).Item("BTmNam").ToString
                     PlayerName = ds.Tables(bat).Rows(TCtr).Item("BNam").ToString
                     PlayerBats = ds.Tables(bat).Rows(TCtr).Item("BBats").ToString
                     ' Every numeric cell is read through ToString and CDbl. A DBNull cell becomes
@@ -559,7 +550,6 @@ Partial Public Class CreateWebsiteForm
                 If ds.Tables(bat).Rows(LCtr).Item("BTmNam").ToString = TeamGamesName(DofhmCtr) AndAlso ds.Tables(bat).Rows(LCtr).Item("BLeague").ToString = TeamGamesLeague(DofhmCtr) Then
                     HalfMatch = Not (HalfMatch)
                     PlayerLeague = ds.Tables(bat).Rows(LCtr).Item("BLeague").ToString
-                    PlayerTeam = ds.Tables(bat).Rows(LCtr).Item("BTmNam").ToString
                     PlayerName = ds.Tables(bat).Rows(LCtr).Item("BNam").ToString
                     PlayerBats = ds.Tables(bat).Rows(LCtr).Item("BBats").ToString
                     L1BGameCtr = CDbl(ds.Tables(bat).Rows(LCtr).Item("BGameCtr").ToString)
@@ -679,7 +669,6 @@ Partial Public Class CreateWebsiteForm
                 If ds.Tables(bat).Rows(RCtr).Item("BTmNam").ToString = TeamGamesName(DofhmCtr) AndAlso ds.Tables(bat).Rows(RCtr).Item("BLeague").ToString = TeamGamesLeague(DofhmCtr) Then
                     HalfMatch = Not (HalfMatch)
                     PlayerLeague = ds.Tables(bat).Rows(RCtr).Item("BLeague").ToString
-                    PlayerTeam = ds.Tables(bat).Rows(RCtr).Item("BTmNam").ToString
                     PlayerName = ds.Tables(bat).Rows(RCtr).Item("BNam").ToString
                     PlayerBats = ds.Tables(bat).Rows(RCtr).Item("BBats").ToString
                     L1BGameCtr = CDbl(ds.Tables(bat).Rows(RCtr).Item("BGameCtr").ToString)

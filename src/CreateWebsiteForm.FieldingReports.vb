@@ -18,8 +18,6 @@ Partial Public Class CreateWebsiteForm
         Dim PageTextColor As String
         Dim TitleBackColor As String
         Dim TitleTextColor As String
-        Dim LgDivBackColor As String
-        Dim LgDivTextColor As String
         Dim DataLineBackColor As String
         Dim DataLineTextColor As String
         Dim AltDataLineBackColor As String
@@ -54,8 +52,6 @@ Partial Public Class CreateWebsiteForm
         PageTextColor = GetColorAsText(FieldingReportPageTextColor)
         TitleBackColor = GetColorAsText(FieldingReportTitleBackColor)
         TitleTextColor = GetColorAsText(FieldingReportTitleTextColor)
-        LgDivBackColor = GetColorAsText(FieldingReportLgDivBackColor)
-        LgDivTextColor = GetColorAsText(FieldingReportLgDivTextColor)
         DataLineBackColor = GetColorAsText(FieldingReportDataLineBackColor)
         DataLineTextColor = GetColorAsText(FieldingReportDataLineTextColor)
         AltDataLineBackColor = GetColorAsText(FieldingReportAltDataLineBackColor)

@@ -18,8 +18,6 @@ Partial Public Class CreateWebsiteForm
         Dim gpText As String
         Dim gpTitleBack As String
         Dim gpTitleText As String
-        Dim gpLgBack As String
-        Dim gpLgText As String
         Dim gpLineBack As String
         Dim gpLineText As String
         Dim gpAltBack As String
@@ -241,8 +239,6 @@ Partial Public Class CreateWebsiteForm
         gpText = GetColorAsText(GameReportPageTextColor)
         gpTitleBack = GetColorAsText(GameReportTitleBackColor)
         gpTitleText = GetColorAsText(GameReportTitleTextColor)
-        gpLgBack = GetColorAsText(GameReportLgDivBackColor)
-        gpLgText = GetColorAsText(GameReportLgDivTextColor)
         gpLineBack = GetColorAsText(GameReportDataLineBackColor)
         gpLineText = GetColorAsText(GameReportDataLineTextColor)
         gpAltBack = GetColorAsText(GameReportAltDataLineBackColor)

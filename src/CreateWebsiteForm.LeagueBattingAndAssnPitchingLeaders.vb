@@ -40,8 +40,6 @@ Partial Public Class CreateWebsiteForm
         BattingLeadersReportPageTextColorText = GetColorAsText(BattingLeadersReportPageTextColor)
         BattingLeadersReportTitleBackColorText = GetColorAsText(BattingLeadersReportTitleBackColor)
         BattingLeadersReportTitleTextColorText = GetColorAsText(BattingLeadersReportTitleTextColor)
-        Dim BattingLeadersReportLgDivBackColorText = GetColorAsText(BattingLeadersReportLgDivBackColor)
-        Dim BattingLeadersReportLgDivTextColorText = GetColorAsText(BattingLeadersReportLgDivTextColor)
         Dim BattingLeadersReportDataLineBackColorText = GetColorAsText(BattingLeadersReportDataLineBackColor)
         Dim BattingLeadersReportDataLineTextColorText = GetColorAsText(BattingLeadersReportDataLineTextColor)
         Dim BattingLeadersReportAltDataLineBackColorText = GetColorAsText(BattingLeadersReportAltDataLineBackColor)
@@ -338,8 +336,6 @@ Partial Public Class CreateWebsiteForm
         Dim PitchingLeadersReportPageTextColorText As String
         Dim PitchingLeadersReportTitleBackColorText As String
         Dim PitchingLeadersReportTitleTextColorText As String
-        Dim PitchingLeadersReportLgDivBackColorText As String
-        Dim PitchingLeadersReportLgDivTextColorText As String
         Dim PitchingLeadersReportDataLineBackColorText As String
         Dim PitchingLeadersReportDataLineTextColorText As String
         Dim PitchingLeadersReportAltDataLineBackColorText As String
@@ -353,8 +349,6 @@ Partial Public Class CreateWebsiteForm
         PitchingLeadersReportPageTextColorText = GetColorAsText(PitchingLeadersReportPageTextColor)
         PitchingLeadersReportTitleBackColorText = GetColorAsText(PitchingLeadersReportTitleBackColor)
         PitchingLeadersReportTitleTextColorText = GetColorAsText(PitchingLeadersReportTitleTextColor)
-        PitchingLeadersReportLgDivBackColorText = GetColorAsText(PitchingLeadersReportLgDivBackColor)
-        PitchingLeadersReportLgDivTextColorText = GetColorAsText(PitchingLeadersReportLgDivTextColor)
         PitchingLeadersReportDataLineBackColorText = GetColorAsText(PitchingLeadersReportDataLineBackColor)
         PitchingLeadersReportDataLineTextColorText = GetColorAsText(PitchingLeadersReportDataLineTextColor)
         PitchingLeadersReportAltDataLineBackColorText = GetColorAsText(PitchingLeadersReportAltDataLineBackColor)

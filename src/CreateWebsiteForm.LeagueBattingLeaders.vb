@@ -40,8 +40,6 @@ Partial Public Class CreateWebsiteForm
         Dim TextColor As String
         Dim TitleBackgroundColor As String
         Dim TitleTextColor As String
-        Dim LgDivBackgroundColor As String
-        Dim LgDivTextColor As String
         Dim DataLineBackgroundColor As String
         Dim DataLineTextColor As String
         Dim AltDataLineBackgroundColor As String
@@ -52,8 +50,6 @@ Partial Public Class CreateWebsiteForm
         TextColor = GetColorAsText(BattingLeadersReportPageTextColor)
         TitleBackgroundColor = GetColorAsText(BattingLeadersReportTitleBackColor)
         TitleTextColor = GetColorAsText(BattingLeadersReportTitleTextColor)
-        LgDivBackgroundColor = GetColorAsText(BattingLeadersReportLgDivBackColor)
-        LgDivTextColor = GetColorAsText(BattingLeadersReportLgDivTextColor)
         DataLineBackgroundColor = GetColorAsText(BattingLeadersReportDataLineBackColor)
         DataLineTextColor = GetColorAsText(BattingLeadersReportDataLineTextColor)
         AltDataLineBackgroundColor = GetColorAsText(BattingLeadersReportAltDataLineBackColor)

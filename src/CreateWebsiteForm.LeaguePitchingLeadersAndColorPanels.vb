@@ -40,8 +40,6 @@ Partial Public Class CreateWebsiteForm
         Dim lPageTextColor As String
         Dim lTitleBackColor As String
         Dim lTitleTextColor As String
-        Dim lLgDivBackColor As String
-        Dim lLgDivTextColor As String
         Dim lDataLineBackColor As String
         Dim lDataLineTextColor As String
         Dim lAltDataLineBackColor As String
@@ -54,8 +52,6 @@ Partial Public Class CreateWebsiteForm
         lPageTextColor = GetColorAsText(PitchingLeadersReportPageTextColor)
         lTitleBackColor = GetColorAsText(PitchingLeadersReportTitleBackColor)
         lTitleTextColor = GetColorAsText(PitchingLeadersReportTitleTextColor)
-        lLgDivBackColor = GetColorAsText(PitchingLeadersReportLgDivBackColor)
-        lLgDivTextColor = GetColorAsText(PitchingLeadersReportLgDivTextColor)
         lDataLineBackColor = GetColorAsText(PitchingLeadersReportDataLineBackColor)
         lDataLineTextColor = GetColorAsText(PitchingLeadersReportDataLineTextColor)
         lAltDataLineBackColor = GetColorAsText(PitchingLeadersReportAltDataLineBackColor)

@@ -21,8 +21,8 @@ Partial Public Class CreateWebsiteForm
         Dim ip, ipf As Double
         ' The true innings that the rates divide by, thirds as fractions.
         Dim innings As Double
-        Dim tleague, name2, tname, num As String
-        Dim paab, pg, pgs, pcg, pshut, pinn, p3rd As Double
+        Dim tname, num As String
+        Dim pg, pgs, pcg, pshut, pinn, p3rd As Double
         Dim pr, per, ph, p2bs, p3bs, phr As Double
         Dim pbb, phb, pso, pwin, ploss, psave, pbs, pbf As Double
         Dim teamLg(), tteams(), tpos(), tempteams() As String
@@ -43,11 +43,8 @@ Partial Public Class CreateWebsiteForm
         opTeamexists = False
         ip = 0
         ipf = 0
-        tleague = ""
-        name2 = ""
         tname = ""
         num = ""
-        paab = 0
         pg = 0
         pgs = 0
         pcg = 0
@@ -74,8 +71,6 @@ Partial Public Class CreateWebsiteForm
         Dim pColorText As String = GetColorAsText(PitchingReportPageTextColor)
         Dim olbackcolor As String = GetColorAsText(PitchingReportTitleBackColor)
         Dim oltextcolor As String = GetColorAsText(PitchingReportTitleTextColor)
-        Dim tdbackcolor As String = GetColorAsText(PitchingReportLgDivBackColor)
-        Dim tdtextcolor As String = GetColorAsText(PitchingReportLgDivTextColor)
         Dim edbackcolor As String = GetColorAsText(PitchingReportDataLineBackColor)
         Dim edtextcolor As String = GetColorAsText(PitchingReportDataLineTextColor)
         Dim odbackcolor As String = GetColorAsText(PitchingReportAltDataLineBackColor)
@@ -222,8 +217,6 @@ Partial Public Class CreateWebsiteForm
                 If ds.Tables(pit).Rows(nCtr)("PTmNam").ToString = sTeamNames(ctr) AndAlso _
                 ds.Tables(pit).Rows(nCtr)("PLeague").ToString = sTeamLgs(ctr) Then
                     pitchinga = Not pitchinga
-                    tleague = ds.Tables(pit).Rows(nCtr)("PLeague").ToString
-                    name2 = ""
                     tname = ds.Tables(pit).Rows(nCtr)("PNam").ToString
                     num = ds.Tables(pit).Rows(nCtr)("PThrows").ToString
                     pg = CDbl(ds.Tables(pit).Rows(nCtr)("PGames").ToString)

@@ -18,7 +18,6 @@ Partial Public Class CreateWebsiteForm
     Private Sub SaveCustomColors()
 
         Dim intFile As Integer
-        Dim strAppPath As String
 
         ' FreeFile returns a file number that is not currently open. That number must stay the
         ' same from FileOpen through every PrintLine to FileClose.
@@ -27,7 +26,6 @@ Partial Public Class CreateWebsiteForm
         ' Strips the executable's file name from its full path, leaving the folder with its
         ' trailing separator. For example, a 20-character path that ends in an 8-character file
         ' name keeps its first 12 characters.
-        strAppPath = Application.ExecutablePath.Substring(0, Application.ExecutablePath.Length - System.IO.Path.GetFileName(Application.ExecutablePath).Length)
         ' The file name is joined onto appDir by plain concatenation, so appDir must already end
         ' with a path separator. Otherwise the name runs into the last folder name.
         FileOpen(intFile, appDir + "HTML-Colors.dat", OpenMode.Output, OpenAccess.Write)
