@@ -18,21 +18,21 @@ Public Class DataLocationForm
         mdbDir = MDBLocationLabel.Text
 
         'Open (or create) settings.dat
-        Dim Data As Integer
-        Data = FreeFile()
+        Dim fileNum As Integer
+        fileNum = FreeFile()
         ' OpenMode.Output replaces any existing settings.dat, and appDir must end in a separator
         ' because the file name is appended directly.
-        FileOpen(Data, appDir + "settings.dat", OpenMode.Output)
+        FileOpen(fileNum, appDir + "settings.dat", OpenMode.Output)
 
         'Write data locations to setting.dat
-        PrintLine(Data, datDir)
+        PrintLine(fileNum, datDir)
         ' The reader of settings.dat must expect this line order: .DAT, website, then database
         ' folder.
-        PrintLine(Data, webDir)
-        PrintLine(Data, mdbDir)
+        PrintLine(fileNum, webDir)
+        PrintLine(fileNum, mdbDir)
 
         'Close settings.dat
-        FileClose(Data)
+        FileClose(fileNum)
 
         'Close out setup window
         Me.Close()

@@ -178,23 +178,23 @@ Public Class MainForm
             DATDirStatusLabel.ToolTipText = ".DAT Directory is NOT valid!  Please change the location by going to Data->Data Locations..."
         Else
             DATDirStatusLabel.BackColor = Color.Green
-            ' Chr(13) & Chr(10) puts the path on its own line, both in the tooltip and in the
+            ' vbCrLf puts the path on its own line, both in the tooltip and in the
             ' message box shown when the light is clicked.
-            DATDirStatusLabel.ToolTipText = ".DAT Directory is valid." & Chr(13) & Chr(10) & datDir
+            DATDirStatusLabel.ToolTipText = ".DAT Directory is valid." & vbCrLf & datDir
         End If
         If System.IO.Directory.Exists(webDir) = False Then
             WebDirStatusLabel.BackColor = Color.Red
             WebDirStatusLabel.ToolTipText = "Website Directory is NOT valid!  Please change the location by going to Data->Data Locations..."
         Else
             WebDirStatusLabel.BackColor = Color.Green
-            WebDirStatusLabel.ToolTipText = "Website Directory is valid." & Chr(13) & Chr(10) & webDir
+            WebDirStatusLabel.ToolTipText = "Website Directory is valid." & vbCrLf & webDir
         End If
         If System.IO.Directory.Exists(mdbDir) = False Then
             MDBDirStatusLabel.BackColor = Color.Red
             MDBDirStatusLabel.ToolTipText = "Database Directory is NOT valid!  Please change the location by going to Data->Data Locations..."
         Else
             MDBDirStatusLabel.BackColor = Color.Green
-            MDBDirStatusLabel.ToolTipText = "Database Directory is valid." & Chr(13) & Chr(10) & mdbDir
+            MDBDirStatusLabel.ToolTipText = "Database Directory is valid." & vbCrLf & mdbDir
         End If
     End Sub
 
@@ -232,21 +232,21 @@ Public Class MainForm
             DATDirStatusLabel.ToolTipText = ".DAT Directory is NOT valid!  Please change the location by going to Data->Data Locations..."
         Else
             DATDirStatusLabel.BackColor = Color.Green
-            DATDirStatusLabel.ToolTipText = ".DAT Directory is valid." & Chr(13) & Chr(10) & datDir
+            DATDirStatusLabel.ToolTipText = ".DAT Directory is valid." & vbCrLf & datDir
         End If
         If System.IO.Directory.Exists(webDir) = False Then
             WebDirStatusLabel.BackColor = Color.Red
             WebDirStatusLabel.ToolTipText = "Website Directory is NOT valid!  Please change the location by going to Data->Data Locations..."
         Else
             WebDirStatusLabel.BackColor = Color.Green
-            WebDirStatusLabel.ToolTipText = "Website Directory is valid." & Chr(13) & Chr(10) & webDir
+            WebDirStatusLabel.ToolTipText = "Website Directory is valid." & vbCrLf & webDir
         End If
         If System.IO.Directory.Exists(mdbDir) = False Then
             MDBDirStatusLabel.BackColor = Color.Red
             MDBDirStatusLabel.ToolTipText = "Database Directory is NOT valid!  Please change the location by going to Data->Data Locations..."
         Else
             MDBDirStatusLabel.BackColor = Color.Green
-            MDBDirStatusLabel.ToolTipText = "Database Directory is valid." & Chr(13) & Chr(10) & mdbDir
+            MDBDirStatusLabel.ToolTipText = "Database Directory is valid." & vbCrLf & mdbDir
         End If
     End Sub
 
