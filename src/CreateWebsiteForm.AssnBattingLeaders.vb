@@ -19,21 +19,21 @@ Partial Public Class CreateWebsiteForm
         ' DoEvents lets the label repaint while the work below runs on the UI thread.
         System.Windows.Forms.Application.DoEvents()
 
-        Dim bgcolor As String
-        Dim txtcolor As String
-        Dim htcolor As String
-        Dim hdcolor As String
-        Dim http As String
+        Dim altBack As String
+        Dim altText As String
+        Dim lineText As String
+        Dim lineBack As String
+        Dim linkColor As String
 
         Dim PageBColor As String = GetColorAsText(BattingLeadersReportPageBackColor)
         Dim PageTColor As String = GetColorAsText(BattingLeadersReportPageTextColor)
         Dim TitleBColor As String = GetColorAsText(BattingLeadersReportTitleBackColor)
         Dim TitleTColor As String = GetColorAsText(BattingLeadersReportTitleTextColor)
-        hdcolor = GetColorAsText(BattingLeadersReportDataLineBackColor)
-        htcolor = GetColorAsText(BattingLeadersReportDataLineTextColor)
-        bgcolor = GetColorAsText(BattingLeadersReportAltDataLineBackColor)
-        txtcolor = GetColorAsText(BattingLeadersReportAltDataLineTextColor)
-        http = GetColorAsText(BattingLeadersReportLinkColor)
+        lineBack = GetColorAsText(BattingLeadersReportDataLineBackColor)
+        lineText = GetColorAsText(BattingLeadersReportDataLineTextColor)
+        altBack = GetColorAsText(BattingLeadersReportAltDataLineBackColor)
+        altText = GetColorAsText(BattingLeadersReportAltDataLineTextColor)
+        linkColor = GetColorAsText(BattingLeadersReportLinkColor)
 
 
         Dim SQL() As String
@@ -99,7 +99,7 @@ Partial Public Class CreateWebsiteForm
         FileOpen(k, webDir & "BattingLeaders.html", OpenMode.Output, OpenAccess.Write)
         PrintLine(k, "<HTML>")
         PrintLine(k, "<HEAD><TITLE>Batting Leaders</TITLE></HEAD>")
-        PrintLine(k, "<BODY BGCOLOR=""#" & PageBColor & """ LINK=""#" & http & """ VLINK=""#" & http & _
+        PrintLine(k, "<BODY BGCOLOR=""#" & PageBColor & """ LINK=""#" & linkColor & """ VLINK=""#" & linkColor & _
                              """ TEXT=""#" & PageTColor & """>")
         PrintLine(k, "<CENTER><FONT FACE=""Tahoma"">")
 
@@ -147,17 +147,17 @@ Partial Public Class CreateWebsiteForm
                 boolflag = Not (boolflag)
                 If boolflag Then
                     ' Team names link to "<team>-Batting.html" in the same folder as this page.
-                    PrintLine(k, "<TR BGCOLOR=""#" & bgcolor & """><TD><FONT COLOR=""#" & _
-                              txtcolor & """>" & ds.Tables(0).Rows(i)("BNam").ToString & "</FONT></TD><TD><FONT COLOR=""#" & _
-                              txtcolor & """><A HREF=""" & ds.Tables(0).Rows(i)("BTmNam").ToString & "-Batting.html"">" & _
+                    PrintLine(k, "<TR BGCOLOR=""#" & altBack & """><TD><FONT COLOR=""#" & _
+                              altText & """>" & ds.Tables(0).Rows(i)("BNam").ToString & "</FONT></TD><TD><FONT COLOR=""#" & _
+                              altText & """><A HREF=""" & ds.Tables(0).Rows(i)("BTmNam").ToString & "-Batting.html"">" & _
                               ds.Tables(0).Rows(i)("BTmNam").ToString & "</A></FONT></TD>" & _
-                              "<TD ALIGN=RIGHT><FONT COLOR=""#" & txtcolor & """>" & ds.Tables(0).Rows(i)(5).ToString & "</FONT></TD></TR>")
+                              "<TD ALIGN=RIGHT><FONT COLOR=""#" & altText & """>" & ds.Tables(0).Rows(i)(5).ToString & "</FONT></TD></TR>")
                 Else
-                    PrintLine(k, "<TR BGCOLOR=""#" & hdcolor & """><TD><FONT COLOR=""#" & htcolor & """>" & _
+                    PrintLine(k, "<TR BGCOLOR=""#" & lineBack & """><TD><FONT COLOR=""#" & lineText & """>" & _
                              ds.Tables(0).Rows(i)("BNam").ToString & "</FONT></TD><TD><FONT COLOR=""#" & _
-                             htcolor & """><A HREF=""" & ds.Tables(0).Rows(i)("BTmNam").ToString & "-Batting.html"">" & _
+                             lineText & """><A HREF=""" & ds.Tables(0).Rows(i)("BTmNam").ToString & "-Batting.html"">" & _
                              ds.Tables(0).Rows(i)("BTmNam").ToString & "</A></FONT></TD>" & _
-                             "<TD ALIGN=RIGHT><FONT COLOR=""#" & htcolor & """>" & ds.Tables(0).Rows(i)(5).ToString & "</FONT></TD></TR>")
+                             "<TD ALIGN=RIGHT><FONT COLOR=""#" & lineText & """>" & ds.Tables(0).Rows(i)(5).ToString & "</FONT></TD></TR>")
                 End If
                 reccount = reccount + 1
                 ' Stops at MaxRecords rows, so players tied at 25th place are cut by name order.
@@ -187,22 +187,22 @@ Partial Public Class CreateWebsiteForm
         ProgressLabel.Text = "Creating Batting Leaders Report..."
         System.Windows.Forms.Application.DoEvents()
 
-        Dim bgcolor As String
-        Dim txtcolor As String
-        Dim htcolor As String
-        Dim hdcolor As String
-        Dim http As String
+        Dim altBack As String
+        Dim altText As String
+        Dim lineText As String
+        Dim lineBack As String
+        Dim linkColor As String
 
 
         Dim PageBColor As String = GetColorAsText(BattingLeadersReportPageBackColor)
         Dim PageTColor As String = GetColorAsText(BattingLeadersReportPageTextColor)
         Dim TitleBColor As String = GetColorAsText(BattingLeadersReportTitleBackColor)
         Dim TitleTColor As String = GetColorAsText(BattingLeadersReportTitleTextColor)
-        hdcolor = GetColorAsText(BattingLeadersReportDataLineBackColor)
-        htcolor = GetColorAsText(BattingLeadersReportDataLineTextColor)
-        bgcolor = GetColorAsText(BattingLeadersReportAltDataLineBackColor)
-        txtcolor = GetColorAsText(BattingLeadersReportAltDataLineTextColor)
-        http = GetColorAsText(BattingLeadersReportLinkColor)
+        lineBack = GetColorAsText(BattingLeadersReportDataLineBackColor)
+        lineText = GetColorAsText(BattingLeadersReportDataLineTextColor)
+        altBack = GetColorAsText(BattingLeadersReportAltDataLineBackColor)
+        altText = GetColorAsText(BattingLeadersReportAltDataLineTextColor)
+        linkColor = GetColorAsText(BattingLeadersReportLinkColor)
 
 
         Dim SQL() As String
@@ -279,7 +279,7 @@ Partial Public Class CreateWebsiteForm
         FileOpen(k, webDir & "BattingLeaders.html", OpenMode.Output, OpenAccess.Write)
         PrintLine(k, "<HTML>")
         PrintLine(k, "<HEAD><TITLE>Batting Leaders</TITLE></HEAD>")
-        PrintLine(k, "<BODY BGCOLOR=""#" & PageBColor & """ LINK=""#" & http & """ VLINK=""#" & http & _
+        PrintLine(k, "<BODY BGCOLOR=""#" & PageBColor & """ LINK=""#" & linkColor & """ VLINK=""#" & linkColor & _
                              """ TEXT=""#" & PageTColor & """>")
         PrintLine(k, "<CENTER><FONT FACE=""Tahoma"">")
 
@@ -319,16 +319,16 @@ Partial Public Class CreateWebsiteForm
                 boolflag = ((j \ 3) + i) Mod 2 = 0
                 If boolflag Then
                     sLineItems(j, i) = "<TD><FONT COLOR=""#" & _
-                          txtcolor & """>" & ds.Tables(0).Rows(i)("BNam").ToString & "</FONT></TD><TD><FONT COLOR=""#" & _
-                          txtcolor & """><A HREF=""" & ds.Tables(0).Rows(i)("BTmNam").ToString & "-Batting.html"">" & _
+                          altText & """>" & ds.Tables(0).Rows(i)("BNam").ToString & "</FONT></TD><TD><FONT COLOR=""#" & _
+                          altText & """><A HREF=""" & ds.Tables(0).Rows(i)("BTmNam").ToString & "-Batting.html"">" & _
                           ds.Tables(0).Rows(i)("BTmNam").ToString & "</A></FONT></TD><TD ALIGN=RIGHT><FONT COLOR=""#" & _
-                          txtcolor & """>" & ds.Tables(0).Rows(i)(5).ToString & "</FONT></TD>"
+                          altText & """>" & ds.Tables(0).Rows(i)(5).ToString & "</FONT></TD>"
                 Else
                     sLineItems(j, i) = "<TD><FONT COLOR=""#" & _
-                          htcolor & """>" & ds.Tables(0).Rows(i)("BNam").ToString & "</FONT></TD><TD><FONT COLOR=""#" & _
-                          htcolor & """><A HREF=""" & ds.Tables(0).Rows(i)("BTmNam").ToString & "-Batting.html"">" & _
+                          lineText & """>" & ds.Tables(0).Rows(i)("BNam").ToString & "</FONT></TD><TD><FONT COLOR=""#" & _
+                          lineText & """><A HREF=""" & ds.Tables(0).Rows(i)("BTmNam").ToString & "-Batting.html"">" & _
                           ds.Tables(0).Rows(i)("BTmNam").ToString & "</A></FONT></TD><TD ALIGN=RIGHT><FONT COLOR=""#" & _
-                          htcolor & """>" & ds.Tables(0).Rows(i)(5).ToString & "</FONT></TD>"
+                          lineText & """>" & ds.Tables(0).Rows(i)(5).ToString & "</FONT></TD>"
                 End If
                 reccount = reccount + 1
                 If reccount = MaxRecords Then
@@ -353,11 +353,11 @@ Partial Public Class CreateWebsiteForm
             For i = 0 To 24
                 boolflag = Not (boolflag)
                 If boolflag Then
-                    PrintLine(k, "<TR BGCOLOR=""#" & bgcolor & """>" & sLineItems(l, i) & "<TD>&nbsp</TD><TD>&nbsp</TD><TD>&nbsp</TD><TD>&nbsp</TD><TD>&nbsp</TD><TD>&nbsp</TD><TD>&nbsp</TD><TD>&nbsp</TD><TD>&nbsp</TD><TD>&nbsp</TD>" & _
+                    PrintLine(k, "<TR BGCOLOR=""#" & altBack & """>" & sLineItems(l, i) & "<TD>&nbsp</TD><TD>&nbsp</TD><TD>&nbsp</TD><TD>&nbsp</TD><TD>&nbsp</TD><TD>&nbsp</TD><TD>&nbsp</TD><TD>&nbsp</TD><TD>&nbsp</TD><TD>&nbsp</TD>" & _
                     sLineItems(l + 1, i) & "<TD>&nbsp</TD><TD>&nbsp</TD><TD>&nbsp</TD><TD>&nbsp</TD><TD>&nbsp</TD><TD>&nbsp</TD><TD>&nbsp</TD><TD>&nbsp</TD><TD>&nbsp</TD><TD>&nbsp</TD>" & _
                     sLineItems(l + 2, i) & "</TR>")
                 Else
-                    PrintLine(k, "<TR BGCOLOR=""#" & hdcolor & """>" & sLineItems(l, i) & "<TD>&nbsp</TD><TD>&nbsp</TD><TD>&nbsp</TD><TD>&nbsp</TD><TD>&nbsp</TD><TD>&nbsp</TD><TD>&nbsp</TD><TD>&nbsp</TD><TD>&nbsp</TD><TD>&nbsp</TD>" & _
+                    PrintLine(k, "<TR BGCOLOR=""#" & lineBack & """>" & sLineItems(l, i) & "<TD>&nbsp</TD><TD>&nbsp</TD><TD>&nbsp</TD><TD>&nbsp</TD><TD>&nbsp</TD><TD>&nbsp</TD><TD>&nbsp</TD><TD>&nbsp</TD><TD>&nbsp</TD><TD>&nbsp</TD>" & _
                     sLineItems(l + 1, i) & "<TD>&nbsp</TD><TD>&nbsp</TD><TD>&nbsp</TD><TD>&nbsp</TD><TD>&nbsp</TD><TD>&nbsp</TD><TD>&nbsp</TD><TD>&nbsp</TD><TD>&nbsp</TD><TD>&nbsp</TD>" & _
                     sLineItems(l + 2, i) & "</TR>")
                 End If
