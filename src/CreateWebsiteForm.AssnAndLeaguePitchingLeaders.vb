@@ -91,7 +91,7 @@ Partial Public Class CreateWebsiteForm
 
         ' Every cell starts as an empty string, so a category with fewer than 25 qualifying
         ' pitchers prints blank cells instead of failing.
-        For Counter1 = 0 To 24
+        For Counter1 = 0 To NumOfPlayers - 1
             DataArray(0, Counter1) = ""
             DataArray(1, Counter1) = ""
             DataArray(2, Counter1) = ""
@@ -208,7 +208,7 @@ Partial Public Class CreateWebsiteForm
             ' runs of 10 filler cells. The heading spans (3+10+3+10+3) must match the data rows
             ' below.
             PrintLine(FileNum2, "<TR BGCOLOR=" & Chr(34) & "#" & TitleBkColor & Chr(34) & "><TD COLSPAN=3 ALIGN=CENTER><B><FONT COLOR=" & Chr(34) & "#" & TitleTextColor & Chr(34) & ">" & HeadingArray(rowCtr) & "</FONT></B></TD><TD COLSPAN=10>&nbsp</TD><TD COLSPAN=3 ALIGN=CENTER><B><FONT COLOR=" & Chr(34) & "#" & TitleTextColor & Chr(34) & ">" & HeadingArray(rowCtr + 1) & "</FONT></B></TD><TD COLSPAN=10>&nbsp</TD><TD COLSPAN=3 ALIGN=CENTER><B><FONT COLOR=" & Chr(34) & "#" & TitleTextColor & Chr(34) & ">" & HeadingArray(rowCtr + 2) & "</FONT></B></TD></TR>")
-            For colCtr = 0 To 24
+            For colCtr = 0 To NumOfPlayers - 1
                 DataLineAlt = Not DataLineAlt
                 If DataLineAlt = True Then
                     PrintLine(FileNum2, "<TR BGCOLOR=" & Chr(34) & "#" & DataLineBkColorB & Chr(34) & ">" & DataArray(rowCtr, colCtr) & "<TD>&nbsp</TD><TD>&nbsp</TD><TD>&nbsp</TD><TD>&nbsp</TD><TD>&nbsp</TD><TD>&nbsp</TD><TD>&nbsp</TD><TD>&nbsp</TD><TD>&nbsp</TD><TD>&nbsp</TD>" & DataArray(rowCtr + 1, colCtr) & "<TD>&nbsp</TD><TD>&nbsp</TD><TD>&nbsp</TD><TD>&nbsp</TD><TD>&nbsp</TD><TD>&nbsp</TD><TD>&nbsp</TD><TD>&nbsp</TD><TD>&nbsp</TD><TD>&nbsp</TD>" & DataArray(rowCtr + 2, colCtr) & "</TR>")

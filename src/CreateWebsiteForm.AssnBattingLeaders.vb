@@ -253,9 +253,9 @@ Partial Public Class CreateWebsiteForm
         ' One row of cells per category (12) and one slot per rank (25). Cells start as "", so a
         ' category with fewer than 25 players, such as Batting Average, adds no cells in the rows
         ' it lacks.
-        ReDim sLineItems(11, 24)
+        ReDim sLineItems(numtables - 1, MaxRecords - 1)
         i = 0
-        Do While i < 25
+        Do While i < MaxRecords
             sLineItems(0, i) = ""
             sLineItems(1, i) = ""
             sLineItems(2, i) = ""
@@ -350,7 +350,7 @@ Partial Public Class CreateWebsiteForm
             PrintLine(k, "<TR BGCOLOR=""#" & TitleBColor & """><TD COLSPAN=3 ALIGN=CENTER><B><FONT COLOR=""#" & TitleTColor & """>" & strName(l) & "</FONT></B></TD><TD COLSPAN=10>&nbsp</TD><TD COLSPAN=3 ALIGN=CENTER><B><FONT COLOR=""#" & TitleTColor & """>" & strName(l + 1) & "</FONT></B></TD><TD COLSPAN=10>&nbsp</TD><TD COLSPAN=3 ALIGN=CENTER><B><FONT COLOR=""#" & TitleTColor & """>" & strName(l + 2) & "</FONT></B></TD></TR>")
             ' Always prints 25 rows. Because 25 is odd, the shading flag ends each band flipped,
             ' and consecutive bands start with opposite colors.
-            For i = 0 To 24
+            For i = 0 To MaxRecords - 1
                 boolflag = Not (boolflag)
                 If boolflag Then
                     PrintLine(k, "<TR BGCOLOR=""#" & altBack & """>" & sLineItems(l, i) & "<TD>&nbsp</TD><TD>&nbsp</TD><TD>&nbsp</TD><TD>&nbsp</TD><TD>&nbsp</TD><TD>&nbsp</TD><TD>&nbsp</TD><TD>&nbsp</TD><TD>&nbsp</TD><TD>&nbsp</TD>" & _

@@ -288,7 +288,7 @@ Partial Public Class CreateWebsiteForm
                 "</FONT></B></TD><TD COLSPAN=10>&nbsp</TD><TD COLSPAN=3 ALIGN=CENTER><B><FONT COLOR=""#" & BattingLeadersReportTitleTextColorText & """>" & DetailArray(offset1 + 1) & "</FONT></B></TD><TD COLSPAN=10>&nbsp</TD><TD COLSPAN=3 ALIGN=CENTER><B><FONT COLOR=""#" & BattingLeadersReportTitleTextColorText & """>" & DetailArray(offset1 + 2) & "</FONT></B></TD></TR>")
 
                 ' Place in the results already made over in the detail Array (3 Across).
-                For loopValueC = 0 To 24
+                For loopValueC = 0 To DetailArraySize
                     databool = Not databool
                     If databool = True Then
                         PrintLine(FileNumber, "<TR BGCOLOR=""#" & BattingLeadersReportAltDataLineBackColorText & """>" & PrintArray(offset1, loopValueC) & "<TD>&nbsp</TD><TD>&nbsp</TD><TD>&nbsp</TD><TD>&nbsp</TD><TD>&nbsp</TD><TD>&nbsp</TD><TD>&nbsp</TD><TD>&nbsp</TD><TD>&nbsp</TD><TD>&nbsp</TD>" & PrintArray(offset1 + 1, loopValueC) & "<TD>&nbsp</TD><TD>&nbsp</TD><TD>&nbsp</TD><TD>&nbsp</TD><TD>&nbsp</TD><TD>&nbsp</TD><TD>&nbsp</TD><TD>&nbsp</TD><TD>&nbsp</TD><TD>&nbsp</TD>" & PrintArray(offset1 + 2, loopValueC) & "</TR>")

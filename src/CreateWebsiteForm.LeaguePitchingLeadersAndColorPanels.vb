@@ -73,7 +73,7 @@ Partial Public Class CreateWebsiteForm
         '************************************************************************
         'This code fills the array with empty strings so that any unused cells show up blank.
         '************************************************************************
-        For i = 0 To 24
+        For i = 0 To lListLimit - 1
             lResultsArray(0, i) = ""
             lResultsArray(1, i) = ""
             lResultsArray(2, i) = ""
@@ -155,7 +155,7 @@ Partial Public Class CreateWebsiteForm
         For lLgCt = 0 To lLgTotal - 1
             ' Every league starts from empty cells, so a short list shows none of the league
             ' before it.
-            ReDim lResultsArray(8, 24)
+            ReDim lResultsArray(8, lListLimit - 1)
 
             '*************************************************************************************
             'This builds the SQL statement for the Variable part of the query.
@@ -296,7 +296,7 @@ Partial Public Class CreateWebsiteForm
                 PrintLine(lCurrentFile, "<TR BGCOLOR=""#" & lTitleBackColor & """><TD COLSPAN=3 ALIGN=CENTER><B><FONT COLOR=""#" & lTitleTextColor & """>" & lColHead(lColCount) & "</FONT></B></TD><TD COLSPAN=10>&nbsp</TD><TD COLSPAN=3 ALIGN=CENTER><B><FONT COLOR=""#" & lTitleTextColor & """>" & lColHead(lColCount + 1) & "</FONT></B></TD><TD COLSPAN=10>&nbsp</TD><TD COLSPAN=3 ALIGN=CENTER><B><FONT COLOR=""#" & lTitleTextColor & """>" & lColHead(lColCount + 2) & "</FONT></B></TD></TR>")
                 ' All 25 rows are always printed. Cells never filled print as empty strings, so
                 ' short lists show blank rows.
-                For lRowsNeeded = 0 To 24
+                For lRowsNeeded = 0 To lListLimit - 1
                     lAlternateRow = Not lAlternateRow
                     If lAlternateRow = True Then
                         PrintLine(lCurrentFile, "<TR BGCOLOR=""#" & lAltDataLineBackColor & """>" & lResultsArray(lColCount, lRowsNeeded) & "<TD>&nbsp</TD><TD>&nbsp</TD><TD>&nbsp</TD><TD>&nbsp</TD><TD>&nbsp</TD><TD>&nbsp</TD><TD>&nbsp</TD><TD>&nbsp</TD><TD>&nbsp</TD><TD>&nbsp</TD>" & lResultsArray(lColCount + 1, lRowsNeeded) & "<TD>&nbsp</TD><TD>&nbsp</TD><TD>&nbsp</TD><TD>&nbsp</TD><TD>&nbsp</TD><TD>&nbsp</TD><TD>&nbsp</TD><TD>&nbsp</TD><TD>&nbsp</TD><TD>&nbsp</TD>" & lResultsArray(lColCount + 2, lRowsNeeded) & "</TR>")
