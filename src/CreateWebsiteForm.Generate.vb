@@ -32,27 +32,27 @@ Partial Public Class CreateWebsiteForm
 
         '**** open a connection to the access database ****
         ' Declare a data adapter to fill the data set
-        Dim selectADO As OleDbDataAdapter
-        Dim dsSeason As String
+        Dim da As OleDbDataAdapter
+        Dim connectString As String
         ' Build the connection stringto the data source
-        dsSeason = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & mdbDir & ssnFile
+        connectString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & mdbDir & ssnFile
         ' Retrieve all data from the Stat_Summary table
-        selectADO = New OleDbDataAdapter("SELECT * FROM Stat_Summary", dsSeason)
+        da = New OleDbDataAdapter("SELECT * FROM Stat_Summary", connectString)
 
         LoadedSeasonLabel.Text = "Current Season Loaded:  " & Path.GetFileNameWithoutExtension(mdbDir & ssnFile)
 
         ' Map the Stat_Summary table to the dataset
-        selectADO.TableMappings.Add("Table", "Stat_Summary")
+        da.TableMappings.Add("Table", "Stat_Summary")
         Try
             ' A failed fill only shows a message and loading carries on, so later tables still
             ' load and this one may be missing or empty.
-            selectADO.Fill(ds, "Stat_Summary")
+            da.Fill(ds, "Stat_Summary")
         Catch ex As Exception
             MsgBox("Error filling dataset from file " & mdbDir & ssnFile & ControlChars.CrLf & ControlChars.CrLf & ex.Message, MsgBoxStyle.Critical, "DALTETEC Database")
         End Try
         ' The adapter variable is reused for each table, so each instance is disposed before the
         ' next is assigned.
-        selectADO.Dispose()
+        da.Dispose()
 
         'show progress
         StartFile.homeForm.StatusLabel.Text = "Loading " & Path.GetFileName(mdbDir & ssnFile) & " - 25 % Complete..."
@@ -60,15 +60,15 @@ Partial Public Class CreateWebsiteForm
 
         ' Rows come back ordered by BABs descending, with BNam then BRBIs breaking ties, so
         ' anything that walks this table in row order sees that order.
-        selectADO = New OleDbDataAdapter("SELECT * FROM Batting_Summary ORDER BY BABs DESC, BNam ASC, BRBIs DESC", dsSeason)
+        da = New OleDbDataAdapter("SELECT * FROM Batting_Summary ORDER BY BABs DESC, BNam ASC, BRBIs DESC", connectString)
         ' Map the Batting_Summary table to the dataset
-        selectADO.TableMappings.Add("Table", "Batting_Summary")
+        da.TableMappings.Add("Table", "Batting_Summary")
         Try
-            selectADO.Fill(ds, "Batting_Summary")
+            da.Fill(ds, "Batting_Summary")
         Catch ex As Exception
             MsgBox("Error filling dataset from file " & mdbDir & ssnFile & ControlChars.CrLf & ControlChars.CrLf & ex.Message, MsgBoxStyle.Critical, "DALTETEC Database")
         End Try
-        selectADO.Dispose()
+        da.Dispose()
 
         'show progress
         StartFile.homeForm.StatusLabel.Text = "Loading " & Path.GetFileName(mdbDir & ssnFile) & " - 50 % Complete..."
@@ -76,29 +76,29 @@ Partial Public Class CreateWebsiteForm
 
         ' Pitchers are ordered the same way, by PInns descending, with PNam then PGames breaking
         ' ties.
-        selectADO = New OleDbDataAdapter("SELECT * FROM Pitching_Summary ORDER BY PInns DESC, PNam ASC, PGames DESC", dsSeason)
+        da = New OleDbDataAdapter("SELECT * FROM Pitching_Summary ORDER BY PInns DESC, PNam ASC, PGames DESC", connectString)
         ' Map the Pitching_Summary table to the dataset
-        selectADO.TableMappings.Add("Table", "Pitching_Summary")
+        da.TableMappings.Add("Table", "Pitching_Summary")
         Try
-            selectADO.Fill(ds, "Pitching_Summary")
+            da.Fill(ds, "Pitching_Summary")
         Catch ex As Exception
             MsgBox("Error filling dataset from file " & mdbDir & ssnFile & ControlChars.CrLf & ControlChars.CrLf & ex.Message, MsgBoxStyle.Critical, "DALTETEC Database")
         End Try
-        selectADO.Dispose()
+        da.Dispose()
 
         'show progress
         StartFile.homeForm.StatusLabel.Text = "Loading " & Path.GetFileName(mdbDir & ssnFile) & " - 75 % Complete..."
         Application.DoEvents()
 
-        selectADO = New OleDbDataAdapter("SELECT * FROM Fielding_Summary", dsSeason)
+        da = New OleDbDataAdapter("SELECT * FROM Fielding_Summary", connectString)
         ' Map the Fielding_Summary table to the dataset
-        selectADO.TableMappings.Add("Table", "Fielding_Summary")
+        da.TableMappings.Add("Table", "Fielding_Summary")
         Try
-            selectADO.Fill(ds, "Fielding_Summary")
+            da.Fill(ds, "Fielding_Summary")
         Catch ex As Exception
             MsgBox("Error filling dataset from file " & mdbDir & ssnFile & ControlChars.CrLf & ControlChars.CrLf & ex.Message, MsgBoxStyle.Critical, "DALTETEC Database")
         End Try
-        selectADO.Dispose()
+        da.Dispose()
 
         'show progress
         StartFile.homeForm.StatusLabel.Text = "Loading " & Path.GetFileName(mdbDir & ssnFile) & " - 100 % Complete..."
