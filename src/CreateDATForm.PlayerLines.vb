@@ -85,14 +85,14 @@ Partial Public Class CreateDATForm
                             ' Each field goes through ToString and CDbl, so a null column becomes
                             ' "" and raises an error. That ends the whole loop in the Catch;
                             ' batters added before then stay in the list.
-                            playerGamesByPosition1B(fieldLoop1) = CDbl(ds.Tables("Fielding").Rows(iFielding).Item("FGamesByPos" & CStr(fieldLoop1)).ToString)
+                            playerGamesByPosition1B(fieldLoop1) = CDbl(ds.Tables("Fielding").Rows(iFielding).Item("FGamesByPos" & fieldLoop1).ToString)
                         Next
                         Dim fieldLoop As Integer
                         For fieldLoop = 0 To 9
 
-                            playerErrorsByPosition(fieldLoop) = CDbl(ds.Tables("Fielding").Rows(iFielding).Item("FErrsByPos" & CStr(fieldLoop)).ToString)
-                            playerAssistsByPosition(fieldLoop) = CDbl(ds.Tables("Fielding").Rows(iFielding).Item("FAssistsByPos" & CStr(fieldLoop)).ToString)
-                            playerPutOutsByPosition(fieldLoop) = CDbl(ds.Tables("Fielding").Rows(iFielding).Item("FPutOutsByPos" & CStr(fieldLoop)).ToString)
+                            playerErrorsByPosition(fieldLoop) = CDbl(ds.Tables("Fielding").Rows(iFielding).Item("FErrsByPos" & fieldLoop).ToString)
+                            playerAssistsByPosition(fieldLoop) = CDbl(ds.Tables("Fielding").Rows(iFielding).Item("FAssistsByPos" & fieldLoop).ToString)
+                            playerPutOutsByPosition(fieldLoop) = CDbl(ds.Tables("Fielding").Rows(iFielding).Item("FPutOutsByPos" & fieldLoop).ToString)
 
                         Next
 

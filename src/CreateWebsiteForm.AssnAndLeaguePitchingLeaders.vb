@@ -125,7 +125,7 @@ Partial Public Class CreateWebsiteForm
 '     2.  We can only read approx 100 rows at time from access
         For Counter1 = 0 To NumOfLines - 1
             ' Part numbers shown to the user are 0-based, running 0 to 7.
-            ProgressLabel.Text = "Creating Pitching Leaders Part " & CStr(Counter1) & "..."
+            ProgressLabel.Text = "Creating Pitching Leaders Part " & Counter1 & "..."
             System.Windows.Forms.Application.DoEvents()
             'Fill ClubSet with all record from mySQL and ClubData
             ClubSet = New DataSet()
@@ -351,7 +351,7 @@ Partial Public Class CreateWebsiteForm
             PrintLine(FileNum2, "<CENTER><H2>Pitching Leaders For League " & Leagues(Counter1) & "</H2></CENTER>")
 
             For Counter2 = 0 To NumOfLines - 1
-                ProgressLabel.Text = "Creating League(" & Leagues(Counter1) & ") Pitching Leaders Part " & CStr(Counter2) & "..."
+                ProgressLabel.Text = "Creating League(" & Leagues(Counter1) & ") Pitching Leaders Part " & Counter2 & "..."
                 System.Windows.Forms.Application.DoEvents()
                 'Fill ClubSet with all record from mySQL and ClubData
                 ClubSet = New DataSet()

@@ -231,7 +231,7 @@ Partial Public Class CreateWebsiteForm
 
                 'show progress every 5 games
                 If ((i - 1) Mod 5) = 0 Then
-                    ProgressLabel.Text = "Processing Box Scores... " & CStr(i - 1) & " Completed"
+                    ProgressLabel.Text = "Processing Box Scores... " & (i - 1) & " Completed"
                     Application.DoEvents()
                 End If
 

@@ -194,7 +194,7 @@ Partial Public Class CreateWebsiteForm
             For loopValueR = 0 To ReportSize
 
                 ' Update the status as to which part of the database file is being worked on.
-                ProgressLabel.Text = "Creating League(" & LeagueArray(loopValueL) & ") Batting Leaders Part " & CStr(loopValueR) & "..."
+                ProgressLabel.Text = "Creating League(" & LeagueArray(loopValueL) & ") Batting Leaders Part " & loopValueR & "..."
                 ' Lets the per-category progress text show before the query blocks.
                 Application.DoEvents()
 
@@ -411,7 +411,7 @@ Partial Public Class CreateWebsiteForm
 
         For loopValueR = 0 To ReportSize
 
-            ProgressLabel.Text = "Creating Pitching Leaders Part " & CStr(loopValueR) & "..."
+            ProgressLabel.Text = "Creating Pitching Leaders Part " & loopValueR & "..."
             Application.DoEvents()
 
             ' Variable used to hold our dataset when extracting data.

@@ -181,7 +181,7 @@ Partial Public Class CreateWebsiteForm
 
             For i = 0 To 7
 
-                ProgressLabel.Text = "Creating League(" & lLgArray(lLgCt) & ") Pitching Leaders Part " & CStr(i) & "..."
+                ProgressLabel.Text = "Creating League(" & lLgArray(lLgCt) & ") Pitching Leaders Part " & i & "..."
                 ' The label is refreshed once for each of the eight queries in each league. The
                 ' part number starts at 0.
                 System.Windows.Forms.Application.DoEvents()
