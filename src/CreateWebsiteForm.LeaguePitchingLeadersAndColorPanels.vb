@@ -63,27 +63,9 @@ Partial Public Class CreateWebsiteForm
         ' mdbDir and ssnFile are joined with no separator, so mdbDir must already end with one.
         Data_String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & mdbDir & ssnFile
 
-        '8 means 8 individual stats (0 to 7) and 1 last row of blanks
-        ReDim lResultsArray(8, 24)
-
         ' This limit must not exceed 25, because the second dimension of lResultsArray only holds
         ' rows 0 to 24.
         lListLimit = 25
-
-        '************************************************************************
-        'This code fills the array with empty strings so that any unused cells show up blank.
-        '************************************************************************
-        For i = 0 To lListLimit - 1
-            lResultsArray(0, i) = ""
-            lResultsArray(1, i) = ""
-            lResultsArray(2, i) = ""
-            lResultsArray(3, i) = ""
-            lResultsArray(4, i) = ""
-            lResultsArray(5, i) = ""
-            lResultsArray(6, i) = ""
-            lResultsArray(7, i) = ""
-            lResultsArray(8, i) = ""
-        Next
 
         ReDim lVariableDataSQL(15)
         ReDim lColHead(15)
@@ -155,7 +137,22 @@ Partial Public Class CreateWebsiteForm
         For lLgCt = 0 To lLgTotal - 1
             ' Every league starts from empty cells, so a short list shows none of the league
             ' before it.
-            ReDim lResultsArray(8, lListLimit - 1)
+            '8 means 8 individual stats (0 to 7) and 1 last row of blanks
+            ReDim lResultsArray(8, 24)
+            '************************************************************************
+            'This code fills the array with empty strings so that any unused cells show up blank.
+            '************************************************************************
+            For i = 0 To lListLimit - 1
+                lResultsArray(0, i) = ""
+                lResultsArray(1, i) = ""
+                lResultsArray(2, i) = ""
+                lResultsArray(3, i) = ""
+                lResultsArray(4, i) = ""
+                lResultsArray(5, i) = ""
+                lResultsArray(6, i) = ""
+                lResultsArray(7, i) = ""
+                lResultsArray(8, i) = ""
+            Next
 
             '*************************************************************************************
             'This builds the SQL statement for the Variable part of the query.
